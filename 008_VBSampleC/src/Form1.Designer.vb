@@ -1,0 +1,73 @@
+Namespace VBSampleC
+Partial Friend Class Form1
+	Inherits System.Windows.Forms.Form
+#Region "Windows フォーム デザイナで生成されたコード "
+	Public WithEvents _lblLp_3 As System.Windows.Forms.Label
+	Public WithEvents _lblLp_2 As System.Windows.Forms.Label
+	Public WithEvents _lblLp_1 As System.Windows.Forms.Label
+	Public WithEvents _lblLp_0 As System.Windows.Forms.Label
+	Public WithEvents Label5 As System.Windows.Forms.Label
+	Public WithEvents _Lbl_No_15 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTP_15 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTM_15 As System.Windows.Forms.Label
+	Public WithEvents _Lbl_No_14 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTP_14 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTM_14 As System.Windows.Forms.Label
+	Public WithEvents _Lbl_No_13 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTP_13 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTM_13 As System.Windows.Forms.Label
+	Public WithEvents _Lbl_No_12 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTP_12 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTM_12 As System.Windows.Forms.Label
+	Public WithEvents _Lbl_No_11 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTP_11 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTM_11 As System.Windows.Forms.Label
+	Public WithEvents _Lbl_No_10 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTP_10 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTM_10 As System.Windows.Forms.Label
+	Public WithEvents _Lbl_No_9 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTP_9 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTM_9 As System.Windows.Forms.Label
+	Public WithEvents _Lbl_No_8 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTP_8 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTM_8 As System.Windows.Forms.Label
+	Public WithEvents _Lbl_No_7 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTP_7 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTM_7 As System.Windows.Forms.Label
+	Public WithEvents _Lbl_No_6 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTP_6 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTM_6 As System.Windows.Forms.Label
+	Public WithEvents _Lbl_No_5 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTP_5 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTM_5 As System.Windows.Forms.Label
+	Public WithEvents _Lbl_No_4 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTP_4 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTM_4 As System.Windows.Forms.Label
+	Public WithEvents _Lbl_No_3 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTP_3 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTM_3 As System.Windows.Forms.Label
+	Public WithEvents _Lbl_No_2 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTP_2 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTM_2 As System.Windows.Forms.Label
+	Public WithEvents _Lbl_No_1 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTP_1 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTM_1 As System.Windows.Forms.Label
+	Public WithEvents _Lbl_No_0 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTP_0 As System.Windows.Forms.Label
+	Public WithEvents Label4 As System.Windows.Forms.Label
+	Public WithEvents _lblLMTM_0 As System.Windows.Forms.Label
+	Public WithEvents Label7 As System.Windows.Forms.Label
+	Public WithEvents Label2 As System.Windows.Forms.Label
+	Public WithEvents Label3 As System.Windows.Forms.Label
+	Public WithEvents Label1 As System.Windows.Forms.Label
+	Public WithEvents CmdDrvMns_Renamed As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+	Public WithEvents CmdDrvPls As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+	Public WithEvents CmdDrvStop As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+	Public WithEvents Lbl_No As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents TextPulse As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents lblLMTM As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents lblLMTP As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents lblLp As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+#End Region 
+End Class
+End Namespace
