@@ -58,52 +58,52 @@ Friend Class Form1
 
     Private Sub COMMAND_BUTTON_CLEAR_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_CLEAR.Click
         ' \[\e$B?tCM$r%/%j%"$9$k\e(B
-        Call Nmc_Lp(MC8043P_BRD_0, M_AXS_ALL, 0)
+        Call Nmc_Lp(gBoardNo, AXIS_ALL, 0)
     End Sub
     Private Sub COMMAND_BUTTON_EXP1_RUN_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_EXP1_RUN.Click
         ' \[\e$BNc(B\e(B1\[\e$B$NELCf\e(B
         Call SetButtonStateForRun()
-        Call Nmc_Range(MC8043P_BRD_0, M_AXS_Y Or M_AXS_Z, 800000)
-        Call Nmc_Acc(MC8043P_BRD_0, M_AXS_Y Or M_AXS_Z, 400)
-        Call Nmc_StartSpd(MC8043P_BRD_0, M_AXS_Y Or M_AXS_Z, 50)
-        Call Nmc_Speed(MC8043P_BRD_0, M_AXS_Y Or M_AXS_Z, 3000)
+        Call Nmc_Range(gBoardNo, AXIS_Y Or AXIS_Z, 800000)
+        Call Nmc_Acc(gBoardNo, AXIS_Y Or AXIS_Z, 400)
+        Call Nmc_StartSpd(gBoardNo, AXIS_Y Or AXIS_Z, 50)
+        Call Nmc_Speed(gBoardNo, AXIS_Y Or AXIS_Z, 3000)
 
         ' \[\e$B9TA0=hM}\e(B
-        Call Nmc_Pulse_VB(MC8043P_BRD_0, M_AXS_Y, 50000)
-        Call Nmc_Pulse_VB(MC8043P_BRD_0, M_AXS_Z, 10000)
+        Call Nmc_Pulse_VB(gBoardNo, AXIS_Y, 50000)
+        Call Nmc_Pulse_VB(gBoardNo, AXIS_Z, 10000)
 
         ' \[\e$B%[%`\e(BOK\[\e$B%\!<%I$GF0:n\e(B
-        Call Nmc_CompP(MC8043P_BRD_0, M_AXS_Y, 15000)
+        Call Nmc_CompP(gBoardNo, AXIS_Y, 15000)
         ' Y and Z are zeroed only after their pulse counts and compare value are set, and before
         ' the sync mode is set. Only Y gets the start command; Label1 describes Z starting when Y
         ' passes 15000.
-        Call Nmc_Lp(MC8043P_BRD_0, M_AXS_Y Or M_AXS_Z, 0)
-        Call Nmc_SyncMode(MC8043P_BRD_0, M_AXS_Y, &H2001, 0)
-        Call Nmc_SyncMode(MC8043P_BRD_0, M_AXS_Z, 0, 1)
-        Call Nmc_Command(MC8043P_BRD_0, M_AXS_Y, &H20)
+        Call Nmc_Lp(gBoardNo, AXIS_Y Or AXIS_Z, 0)
+        Call Nmc_SyncMode(gBoardNo, AXIS_Y, &H2001, 0)
+        Call Nmc_SyncMode(gBoardNo, AXIS_Z, 0, 1)
+        Call Nmc_Command(gBoardNo, AXIS_Y, &H20)
 
     End Sub
     Private Sub COMMAND_BUTTON_EXP2_RUN_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_EXP2_RUN.Click
         ' \[\e$BNc(B\e(B2\[\e$B$NELCf\e(B
         Call SetButtonStateForRun()
-        Call Nmc_Range(MC8043P_BRD_0, M_AXS_X Or M_AXS_Y Or M_AXS_Z, 800000)
-        Call Nmc_Acc(MC8043P_BRD_0, M_AXS_X Or M_AXS_Y Or M_AXS_Z, 400)
-        Call Nmc_StartSpd(MC8043P_BRD_0, M_AXS_X Or M_AXS_Y Or M_AXS_Z, 50)
-        Call Nmc_Speed(MC8043P_BRD_0, M_AXS_X Or M_AXS_Y Or M_AXS_Z, 3000)
+        Call Nmc_Range(gBoardNo, AXIS_X Or AXIS_Y Or AXIS_Z, 800000)
+        Call Nmc_Acc(gBoardNo, AXIS_X Or AXIS_Y Or AXIS_Z, 400)
+        Call Nmc_StartSpd(gBoardNo, AXIS_X Or AXIS_Y Or AXIS_Z, 50)
+        Call Nmc_Speed(gBoardNo, AXIS_X Or AXIS_Y Or AXIS_Z, 3000)
 
         ' \[\e$B9TA0=hM}\e(B
-        Call Nmc_Pulse_VB(MC8043P_BRD_0, M_AXS_X, 500000)
+        Call Nmc_Pulse_VB(gBoardNo, AXIS_X, 500000)
 
         ' \[\e$B%[%`\e(BOK\[\e$B%\!<%I$GF0:n\e(B
-        Call Nmc_CompM(MC8043P_BRD_0, M_AXS_X, -320000)
+        Call Nmc_CompM(gBoardNo, AXIS_X, -320000)
         ' Label2 describes Y and Z stopping when X passes -320000, so X's counter is zeroed before
         ' its compare point is armed. Y and Z are started before X so they are already moving when
         ' X reaches that point.
-        Call Nmc_Lp(MC8043P_BRD_0, M_AXS_X, 0)
-        Call Nmc_SyncMode(MC8043P_BRD_0, M_AXS_X, &H6004, 0)
-        Call Nmc_SyncMode(MC8043P_BRD_0, M_AXS_Y Or M_AXS_Z, 0, &H10)
-        Call Nmc_Command(MC8043P_BRD_0, M_AXS_Y Or M_AXS_Z, &H22)
-        Call Nmc_Command(MC8043P_BRD_0, M_AXS_X, &H21)
+        Call Nmc_Lp(gBoardNo, AXIS_X, 0)
+        Call Nmc_SyncMode(gBoardNo, AXIS_X, &H6004, 0)
+        Call Nmc_SyncMode(gBoardNo, AXIS_Y Or AXIS_Z, 0, &H10)
+        Call Nmc_Command(gBoardNo, AXIS_Y Or AXIS_Z, &H22)
+        Call Nmc_Command(gBoardNo, AXIS_X, &H21)
 
     End Sub
 
@@ -111,18 +111,18 @@ Friend Class Form1
         ' \[\e$BNc(B\e(B3\[\e$B$NELCf\e(B
         ' \[\e$BL\MC8043P_BRD_0OB=hM}\e(B
         Call SetButtonStateForRun()
-        Call Nmc_Range(MC8043P_BRD_0, M_AXS_X Or M_AXS_Y Or M_AXS_Z, 800000)
-        Call Nmc_Acc(MC8043P_BRD_0, M_AXS_X Or M_AXS_Y Or M_AXS_Z, 400)
-        Call Nmc_StartSpd(MC8043P_BRD_0, M_AXS_X Or M_AXS_Y Or M_AXS_Z, 50)
-        Call Nmc_Speed(MC8043P_BRD_0, M_AXS_X Or M_AXS_Y Or M_AXS_Z, 3000)
+        Call Nmc_Range(gBoardNo, AXIS_X Or AXIS_Y Or AXIS_Z, 800000)
+        Call Nmc_Acc(gBoardNo, AXIS_X Or AXIS_Y Or AXIS_Z, 400)
+        Call Nmc_StartSpd(gBoardNo, AXIS_X Or AXIS_Y Or AXIS_Z, 50)
+        Call Nmc_Speed(gBoardNo, AXIS_X Or AXIS_Y Or AXIS_Z, 3000)
 
         ' \[\e$B%[%`\e(BOK\[\e$B%\!<%I$GF0:n\e(B
-        Call Nmc_Lp(MC8043P_BRD_0, M_AXS_X Or M_AXS_Y Or M_AXS_Z, 0)
+        Call Nmc_Lp(gBoardNo, AXIS_X Or AXIS_Y Or AXIS_Z, 0)
         ' Label3 describes a falling XIN3 saving the X, Y and Z positions. All three counters are
         ' zeroed first, so the sync buffer labels show positions measured from zero.
-        Call Nmc_SyncMode(MC8043P_BRD_0, M_AXS_X, &H6080, &H40)
-        Call Nmc_SyncMode(MC8043P_BRD_0, M_AXS_Y Or M_AXS_Z, 0, &H40)
-        Call Nmc_Command(MC8043P_BRD_0, M_AXS_X Or M_AXS_Y Or M_AXS_Z, &H22)
+        Call Nmc_SyncMode(gBoardNo, AXIS_X, &H6080, &H40)
+        Call Nmc_SyncMode(gBoardNo, AXIS_Y Or AXIS_Z, 0, &H40)
+        Call Nmc_Command(gBoardNo, AXIS_X Or AXIS_Y Or AXIS_Z, &H22)
 
     End Sub
 
@@ -130,20 +130,20 @@ Friend Class Form1
         ' \[\e$BNc(B\e(B4\[\e$B$NELCf\e(B
         ' \[\e$BL\MC8043P_BRD_0OB=hM}\e(B
         Call SetButtonStateForRun()
-        Call Nmc_Range(MC8043P_BRD_0, M_AXS_X, 800000)
-        Call Nmc_Acc(MC8043P_BRD_0, M_AXS_X, 400)
-        Call Nmc_StartSpd(MC8043P_BRD_0, M_AXS_X, 50)
-        Call Nmc_Speed(MC8043P_BRD_0, M_AXS_X, 3000)
+        Call Nmc_Range(gBoardNo, AXIS_X, 800000)
+        Call Nmc_Acc(gBoardNo, AXIS_X, 400)
+        Call Nmc_StartSpd(gBoardNo, AXIS_X, 50)
+        Call Nmc_Speed(gBoardNo, AXIS_X, 3000)
 
         ' \[\e$B9TA0=hM}\e(B
-        Call Nmc_Lp(MC8043P_BRD_0, M_AXS_X, 0)
-        Call Nmc_Pulse_VB(MC8043P_BRD_0, M_AXS_X, 15000)
+        Call Nmc_Lp(gBoardNo, AXIS_X, 0)
+        Call Nmc_Pulse_VB(gBoardNo, AXIS_X, 15000)
 
         ' \[\e$B%[%`\e(BOK\[\e$B%\!<%I$GF0:n\e(B
-        Call Nmc_SyncMode(MC8043P_BRD_0, M_AXS_X, &H20, &H402)
-        Call Nmc_WriteReg6(MC8043P_BRD_0, 5000)
-        Call Nmc_WriteReg7(MC8043P_BRD_0, 0)
-        Call Nmc_Command(MC8043P_BRD_0, M_AXS_X, &H20)
+        Call Nmc_SyncMode(gBoardNo, AXIS_X, &H20, &H402)
+        Call Nmc_WriteReg6(gBoardNo, 5000)
+        Call Nmc_WriteReg7(gBoardNo, 0)
+        Call Nmc_Command(gBoardNo, AXIS_X, &H20)
 
     End Sub
     ''' <summary>
@@ -152,8 +152,8 @@ Friend Class Form1
     ''' </summary>
     Private Sub COMMAND_BUTTON_STOP_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_STOP.Click
         ' \[\e$BCf;_\e(B/\[\e$B=*N;\e(B
-        Call Nmc_SyncMode(MC8043P_BRD_0, M_AXS_ALL, 0, 0)
-        Call Nmc_Command(MC8043P_BRD_0, M_AXS_ALL, &H26)
+        Call Nmc_SyncMode(gBoardNo, AXIS_ALL, 0, 0)
+        Call Nmc_Command(gBoardNo, AXIS_ALL, &H26)
         Call SetButtonStateForIdle()
     End Sub
     ''' <summary>
@@ -187,7 +187,7 @@ Friend Class Form1
     ''' </summary>
     Private Sub Form1_Closed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Closed
         ' Form\[\e$B$N=*N;=h9`\e(B
-        Call Nmc_Reset(MC8043P_BRD_0)
+        Call Nmc_Reset(gBoardNo)
         Call MC8043P_Close()
     End Sub
     ''' <summary>
@@ -210,7 +210,7 @@ Friend Class Form1
         ' \[\e$BO@M}0LCV%+%&%s%?\e(BX
         ' \[\e$BN.$l8~$1$r=PNO$9$k\e(B
         Dim lp_Ret As Integer
-        lp_Ret = Nmc_ReadLp(MC8043P_BRD_0, M_AXS_X)
+        lp_Ret = Nmc_ReadLp(gBoardNo, AXIS_X)
         If lp_Ret <> m_X_LP Then
             LABEL_X_LP.Text = lp_Ret
             m_X_LP = lp_Ret
@@ -218,7 +218,7 @@ Friend Class Form1
 
         ' \[\e$BO@M}0LCV%+%&%s%?\e(BY
         ' \[\e$BN.$l8~$1$r=PNO$9$k\e(B
-        lp_Ret = Nmc_ReadLp(MC8043P_BRD_0, M_AXS_Y)
+        lp_Ret = Nmc_ReadLp(gBoardNo, AXIS_Y)
         If lp_Ret <> m_Y_LP Then
             LABEL_Y_LP.Text = lp_Ret
             m_Y_LP = lp_Ret
@@ -226,7 +226,7 @@ Friend Class Form1
 
         ' \[\e$BO@M}0LCV%+%&%s%?\e(BZ
         ' \[\e$BN.$l8~$1$r=PNO$9$k\e(B
-        lp_Ret = Nmc_ReadLp(MC8043P_BRD_0, M_AXS_Z)
+        lp_Ret = Nmc_ReadLp(gBoardNo, AXIS_Z)
         If lp_Ret <> m_Z_LP Then
             LABEL_Z_LP.Text = lp_Ret
             m_Z_LP = lp_Ret
@@ -234,7 +234,7 @@ Friend Class Form1
 
         ' \[\e$BO@M}0LCV%+%&%s%?\e(BU
         ' \[\e$BN.$l8~$1$r=PNO$9$k\e(B
-        lp_Ret = Nmc_ReadLp(MC8043P_BRD_0, M_AXS_U)
+        lp_Ret = Nmc_ReadLp(gBoardNo, AXIS_U)
         If lp_Ret <> m_U_LP Then
             LABEL_U_LP.Text = lp_Ret
             m_U_LP = lp_Ret
@@ -243,7 +243,7 @@ Friend Class Form1
         ' \[\e$BF14|%P%C%U%!%l%8%9%?\e(BX
         ' \[\e$BN.$l8~$1$r=PNO$9$k\e(B
         Dim sb_Ret As Integer
-        sb_Ret = Nmc_ReadSyncBuff(MC8043P_BRD_0, M_AXS_X)
+        sb_Ret = Nmc_ReadSyncBuff(gBoardNo, AXIS_X)
         If sb_Ret <> m_X_SB Then
             LABEL_X_SB.Text = sb_Ret
             m_X_SB = sb_Ret
@@ -251,7 +251,7 @@ Friend Class Form1
 
         ' \[\e$BF14|%P%C%U%!%l%8%9%?\e(BY
         ' \[\e$BN.$l8~$1$r=PNO$9$k\e(B
-        sb_Ret = Nmc_ReadSyncBuff(MC8043P_BRD_0, M_AXS_Y)
+        sb_Ret = Nmc_ReadSyncBuff(gBoardNo, AXIS_Y)
         If sb_Ret <> m_Y_SB Then
             LABEL_Y_SB.Text = sb_Ret
             m_Y_SB = sb_Ret
@@ -259,7 +259,7 @@ Friend Class Form1
 
         ' \[\e$BF1%P%C%U%!%l%8%9%?\e(BZ
         ' \[\e$BN.$l8~$1$r=PNO$9$k\e(B
-        sb_Ret = Nmc_ReadSyncBuff(MC8043P_BRD_0, M_AXS_Z)
+        sb_Ret = Nmc_ReadSyncBuff(gBoardNo, AXIS_Z)
         If sb_Ret <> m_Z_SB Then
             LABEL_Z_SB.Text = sb_Ret
             m_Z_SB = sb_Ret
@@ -267,7 +267,7 @@ Friend Class Form1
 
         ' \[\e$BF1%P%C%U%!%l%8%9%?\e(BU
         ' \[\e$BN.$l8~$1$r=PNO$9$k\e(B
-        sb_Ret = Nmc_ReadSyncBuff(MC8043P_BRD_0, M_AXS_U)
+        sb_Ret = Nmc_ReadSyncBuff(gBoardNo, AXIS_U)
         If sb_Ret <> m_U_SB Then
             LABEL_U_SB.Text = sb_Ret
             m_U_SB = sb_Ret
