@@ -105,50 +105,50 @@ Module Module1
 
 		' 初期化
 		For i = IP_X To gIcCnt - 1
-			flg = MC8000P_DLL.Nmc_Reset(No, i)
+			MC8000P_DLL.Nmc_Reset(No, i)
 
 			' インポートプロファイル ------
 			' モードレジスタ1: +EDPIN有効,パルス出力モード制限なし,カウンタクリア無制限
-			flg = MC8000P_DLL.Nmc_WriteReg1(No, i, &HF, 0)
+			MC8000P_DLL.Nmc_WriteReg1(No, i, &HF, 0)
 			' モードレジスタ2: 
-			flg = MC8000P_DLL.Nmc_WriteReg2(No, i, &HF, &H2000S)
+			MC8000P_DLL.Nmc_WriteReg2(No, i, &HF, &H2000S)
 			' モードレジスタ3:   
 			If (gDeviceID = -24451 Or gDeviceID = -24368) Then
 				' These two IDs are the MC8080P and MC8082P entries in gBdInfo; any other board
 				' gets register 3 cleared.
-				flg = MC8000P_DLL.Nmc_WriteReg3(No, i, &HF, &H4F00S)	' '-OT-LMT,+OT+LMT,-OTLMT有効
+				MC8000P_DLL.Nmc_WriteReg3(No, i, &HF, &H4F00S)	' '-OT-LMT,+OT+LMT,-OTLMT有効
 			Else
-				flg = MC8000P_DLL.Nmc_WriteReg3(No, i, &HF, 0)
+				MC8000P_DLL.Nmc_WriteReg3(No, i, &HF, 0)
 			End If
 			' モードレジスタ4: 汎用
-			flg = MC8000P_DLL.Nmc_WriteReg4(No, i, 0)
+			MC8000P_DLL.Nmc_WriteReg4(No, i, 0)
 			' モードレジスタ5: 汎用
-			flg = MC8000P_DLL.Nmc_WriteReg5(No, i, 0)
+			MC8000P_DLL.Nmc_WriteReg5(No, i, 0)
 
 			' 加速度オフセット
-			flg = MC8000P_DLL.Nmc_AccOfst(No, i, &HF, 0)
+			MC8000P_DLL.Nmc_AccOfst(No, i, &HF, 0)
 			' レンジ設定
-			flg = MC8000P_DLL.Nmc_Range(No, i, &HF, 800000)
+			MC8000P_DLL.Nmc_Range(No, i, &HF, 800000)
 			' ジャーク設定
-			flg = MC8000P_DLL.Nmc_Jerk(No, i, &HF, 1010)
+			MC8000P_DLL.Nmc_Jerk(No, i, &HF, 1010)
 			' 加速度設定
-			flg = MC8000P_DLL.Nmc_Acc(No, i, &HF, 100)
+			MC8000P_DLL.Nmc_Acc(No, i, &HF, 100)
 			' 減速度設定
-			flg = MC8000P_DLL.Nmc_Dec(No, i, &HF, 100)
+			MC8000P_DLL.Nmc_Dec(No, i, &HF, 100)
 			' スタート速度設定
-			flg = MC8000P_DLL.Nmc_StartSpd(No, i, &HF, 100)
+			MC8000P_DLL.Nmc_StartSpd(No, i, &HF, 100)
 			' 速度設定
-			flg = MC8000P_DLL.Nmc_Speed(No, i, &HF, 1000)
+			MC8000P_DLL.Nmc_Speed(No, i, &HF, 1000)
 			' 駆動パルス設定
-			flg = MC8000P_DLL.Nmc_Pulse_VB(No, i, &HF, 10000)
+			MC8000P_DLL.Nmc_Pulse_VB(No, i, &HF, 10000)
 			' コンパレータレジスタ＋設定
-			flg = MC8000P_DLL.Nmc_CompP(No, i, &HF, 0)
+			MC8000P_DLL.Nmc_CompP(No, i, &HF, 0)
 			' コンパレータレジスタ－設定
-			flg = MC8000P_DLL.Nmc_CompM(No, i, &HF, 0)
+			MC8000P_DLL.Nmc_CompM(No, i, &HF, 0)
 			' リニアカウンタ設定
-			flg = MC8000P_DLL.Nmc_Lp(No, i, &HF, 0)
+			MC8000P_DLL.Nmc_Lp(No, i, &HF, 0)
 			' エラカウンタ設定
-			flg = MC8000P_DLL.Nmc_Ep(No, i, &HF, 0)
+			MC8000P_DLL.Nmc_Ep(No, i, &HF, 0)
 		Next i
 
 		MC_Open = True

@@ -34,11 +34,11 @@ namespace Mc8000pWrap
         [DllImport("MC8000P.dll", EntryPoint = "Nmc_CloseAll")]
         public static extern bool Nmc_CloseAll();
         /// <summary>
-        /// DeviceID is an out parameter, so it is written by the driver. Its value is meaningful
+        /// DeviceID is written by the driver. Its value is meaningful
         /// only when the call returns true.
         /// </summary>
         [DllImport("MC8000P.dll", EntryPoint = "Nmc_GetBoardInfo")]
-        public static extern bool Nmc_GetBoardInfo(int No, out ushort DeviceID);
+        public static extern bool Nmc_GetBoardInfo(int No, ref ushort DeviceID);
         [DllImport("MC8000P.dll", EntryPoint = "Nmc_InPort")]
         public static extern int Nmc_InPort(int No, REG_MCX reg);
         [DllImport("MC8000P.dll", EntryPoint = "Nmc_OutPort")]
@@ -426,7 +426,7 @@ namespace Mc8000pWrap
         public static extern Nmc_Status Nmc_MLTExec(int No, int MainIcNo, DATA_MLT_MAIN[] pDataMain, DATA_MLT_SUB[] pDataSub, int DataCnt, int MainIpAxis, int SubIpAxis, bool SpdChgFlg, bool ContinueFlg);
         // ノンブロッキングメソッド
         // ユーザーアプリケーションに割り込みを掛ける為にハンドルを引数に追加した。
-        [DllImport("MC8000P.dll", EntryPoint = "Nmc_MLTExec")]
+        [DllImport("MC8000P.dll", EntryPoint = "Nmc_MLTExec_BG")]
         public static extern Nmc_Status Nmc_MLTExec(IntPtr User_hWnd, int No, int MainIcNo, DATA_MLT_MAIN[] pDataMain, DATA_MLT_SUB[] pDataSub, int DataCnt, int MainIpAxis, int SubIpAxis, bool SpdChgFlg, bool ContinueFlg);
 
         /// <summary>

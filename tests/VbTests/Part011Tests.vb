@@ -6,7 +6,7 @@ Public Class Part011Tests
     Private Const MC8581P As Integer = &HA809
 
     Private Shared Function Lp(label As Label) As Integer
-        Return CInt(label.Text)
+        Return CInt(Val(label.Text))
     End Function
 
     <Fact>

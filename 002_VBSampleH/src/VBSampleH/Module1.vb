@@ -27,8 +27,12 @@ Module Module1
     Public gBdInfo(SUPPORT_BD_CNT) As BD_INFO
 
     '　汎用変数
-    Public Const gBoardNo As Integer = 0
-    Public Const gIcNo As Integer = 0
+    Public Const gBdNo As Integer = 0
+    Public Const gStNo As Integer = 0
+    Public Const AXS_X As Short = AXIS_X
+    Public Const AXS_Y As Short = AXIS_Y
+    Public Const AXS_Z As Short = AXIS_Z
+    Public Const AXS_U As Short = AXIS_U
     Public gDeviceID As Short               'デバイスＩＤ
     Public gBoardName As String             'ボード名称
     Public gIcName As Short                 'ＩＣの種類(IC_MCX304, IC_MCX314AS)
@@ -41,17 +45,17 @@ Module Module1
 
         '　ボード情報の設定
         'MC8043P
-        gBdInfo(0).DeviceID = MC8000P_DLL.MC8043P_ID
+        gBdInfo(0).DeviceID = MC8000P_DLL.ID_MC8043P
         gBdInfo(0).BoardName = "MC8043P"
         gBdInfo(0).IcName = IC_MCX314AS
         gBdInfo(0).IcCnt = 1
         'MC8080P
-        gBdInfo(1).DeviceID = MC8000P_DLL.MC8080P_ID
+        gBdInfo(1).DeviceID = MC8000P_DLL.ID_MC8080P
         gBdInfo(1).BoardName = "MC8080P"
         gBdInfo(1).IcName = IC_MCX304
         gBdInfo(1).IcCnt = 2
         'MC8082P
-        gBdInfo(2).DeviceID = MC8000P_DLL.MC8082P_ID
+        gBdInfo(2).DeviceID = MC8000P_DLL.ID_MC8082P
         gBdInfo(2).BoardName = "MC8082P"
         gBdInfo(2).IcName = IC_MCX304
         gBdInfo(2).IcCnt = 2
@@ -99,7 +103,7 @@ Module Module1
             '　エンコーダモード
             MC8000P_DLL.Nmc_WriteReg2(No, IcNo, 15, 0)       '通常の２倍
             '　ドライバインターフェース
-            If gDeviceID = MC8000P_DLL.MC8080P_ID Or gDeviceID = MC8000P_DLL.MC8082P_ID Then
+            If gDeviceID = MC8000P_DLL.ID_MC8080P Or gDeviceID = MC8000P_DLL.ID_MC8082P Then
                 'サーボON時CWLを有効に
                 MC8000P_DLL.Nmc_WriteReg3(No, IcNo, 15, 20224)
             Else

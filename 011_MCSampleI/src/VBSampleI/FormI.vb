@@ -6,9 +6,9 @@ Public Class FormI
     ''' </summary>
     Dim gBdOpenFlg As Boolean
     Dim gBG_Flg As Boolean
-    ' Nmc_IPMode: the chip that leads a two-chip interpolation, and the chip that follows it; the bits above the axis bits
-    Const IP_MAIN As Integer = &H10
-    Const IP_SUB As Integer = &H20
+    ' Nmc_IPMode: the chip that leads a two-chip interpolation, and the chip that follows it; bits above the axis and mode bits (D0-D8) that FormK's modes use
+    Const IP_MAIN As Integer = &H200
+    Const IP_SUB As Integer = &H400
     Private Sub FormI_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim rc As Boolean
 
