@@ -257,8 +257,10 @@ static void *domain(void)
     return mono_domain_get ? mono_domain_get() : NULL;
 }
 
-/* posts to a window of Mono's System.Windows.Forms through its internal XplatUI.PostMessage,
- * from a thread attached to the domain dom of the _BG caller */
+/* posts to a window of Mono's System.Windows.Forms from a thread attached to the domain dom of
+ * the _BG caller: its internal XplatUI.SendMessage, called from another thread than the window's,
+ * queues the call of the window procedure and returns at once (XplatUI.PostMessage was seen to
+ * deliver one message over and over to a form that shows a box for it) */
 static void post(void *dom, int hwnd, int msg, intptr_t wp, intptr_t lp)
 {
     SYM(void *, mono_thread_attach, (void *));
@@ -270,7 +272,7 @@ static void post(void *dom, int hwnd, int msg, intptr_t wp, intptr_t lp)
     if (!dom || !mono_runtime_invoke || !mono_image_loaded) return;
     void *th = mono_thread_attach(dom), *img = mono_image_loaded("System.Windows.Forms");
     void *cls = img ? mono_class_from_name(img, "System.Windows.Forms", "XplatUI") : NULL;
-    void *m = cls ? mono_class_get_method_from_name(cls, "PostMessage", 4) : NULL;
+    void *m = cls ? mono_class_get_method_from_name(cls, "SendMessage", 4) : NULL;
     intptr_t h = hwnd;
     int32_t ms = msg;
     void *args[] = { &h, &ms, &wp, &lp }, *exc = NULL;
@@ -550,4 +552,11 @@ void m_outport(int no, int adr, int v)
     pthread_mutex_lock(&mu);
     if (board(no)) bd[no].port[adr & 255] = v;
     pthread_mutex_unlock(&mu);
+}
+
+int m_inport(int no, int adr)
+{
+    pthread_mutex_lock(&mu);
+    int v = board(no) ? bd[no].port[adr & 255] : 0;
+    UNLOCK(v);
 }

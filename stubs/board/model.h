@@ -38,6 +38,7 @@ int m_ipstop(int no, int ic);
 int m_setevent(int no, void (*cb)(int), int param);
 int m_readevent(int no, int ic, int *x, int *y, int *z, int *u);
 void m_outport(int no, int adr, int v);
+int m_inport(int no, int adr);
 
 /* m_icset / m_icget items */
 enum { I_IPMODE, I_HLNUM, I_HLV, I_CHLN, I_CNEXT };

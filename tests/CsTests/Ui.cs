@@ -25,6 +25,7 @@ namespace CsTests
         public static readonly List<string> Messages = new List<string>();
 
         [ThreadStatic] static System.Windows.Forms.Timer answerer;
+        static readonly HashSet<Form> answered = new HashSet<Form>();
 
         /// <summary>Answers the boxes from the message loop of the thread that runs the test.</summary>
         static void Answer()
@@ -36,7 +37,7 @@ namespace CsTests
                 foreach (Form f in Application.OpenForms.Cast<Form>().ToList())
                 {
                     if (!MessageText.DeclaringType.IsInstanceOfType(f)) continue;
-                    Messages.Add((string)MessageText.GetValue(f));
+                    if (answered.Add(f)) Messages.Add((string)MessageText.GetValue(f));
                     f.DialogResult = DialogResult.OK;
                     f.Close();
                 }

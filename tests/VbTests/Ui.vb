@@ -10,6 +10,7 @@ Public Module Ui
     Public ReadOnly Messages As New List(Of String)
 
     <ThreadStatic> Private Answerer As Timer
+    Private ReadOnly Answered As New HashSet(Of Form)
 
     ''' <summary>Answers the boxes from the message loop of the thread that runs the test.</summary>
     Private Sub Answer()
@@ -21,7 +22,7 @@ Public Module Ui
     Private Sub Answerer_Tick(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If MessageText.DeclaringType.IsInstanceOfType(f) Then
-                Messages.Add(CStr(MessageText.GetValue(f)))
+                If Answered.Add(f) Then Messages.Add(CStr(MessageText.GetValue(f)))
                 f.DialogResult = DialogResult.OK
                 f.Close()
             End If
