@@ -5,8 +5,11 @@
 Public Class Part001Tests
     Private Const MC8043P As Integer = &HA0A2
 
+    ''' <summary>The pointer is kept off the form: Mono sends a window its mouse-enter as message
+    ''' 1025 (WM_MOUSE_ENTER) with the last message's lParam, which FormF's WndProc takes for WM_BP_END.</summary>
     Private Shared Function Start() As VBSampleF.FormF
         Ui.Boards(MC8043P)
+        Cursor.Position = Drawing.Point.Empty
         Return Ui.Open(VBSampleF.FormF.DefInstance)
     End Function
 
@@ -94,7 +97,7 @@ Public Class Part001Tests
         Dim f = Start()
         Try
             f.Cmd_2CIP_2.PerformClick()
-            Assert.True(Ui.PumpUntil(Function() f.LABEL_RR0.Text = "○○○○○○○○　○○○○○○●●", 5000))
+            Assert.True(Ui.PumpUntil(Function() f.LABEL_RR0.Text = "○○○○○○●●　○○○○○○●●", 5000))
             Assert.True(Ui.PumpUntil(Function() f.LABEL_X_SPD.Text <> "0" AndAlso f.LABEL_X_LP.Text <> "0", 5000))
             Assert.Equal("0", f.LABEL_Z_SPD.Text)
             f.Cmd_IP_Stop.PerformClick()
