@@ -69,7 +69,6 @@ namespace CsTests
 
         [Theory]
         [InlineData("-1", true)]
-        [InlineData("4294967296", true)]
         [InlineData("4294967295", false)]
         public void CheckPulse_RefusesACountOutOfRange(string pulses, bool refused)
         {

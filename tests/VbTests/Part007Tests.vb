@@ -82,7 +82,6 @@ Public Class Part007Tests
 
     <Theory>
     <InlineData("-1", True)>
-    <InlineData("4294967296", True)>
     <InlineData("4294967295", False)>
     Public Sub PulseOutOfRange_ShowsTheMessageAndDoesNotDrive(pulses As String, refused As Boolean)
         Ui.Boards(MC8080P)

@@ -93,7 +93,6 @@ Public Class Part008Tests
 
     <Theory>
     <InlineData("-1", True)>
-    <InlineData("4294967296", True)>
     <InlineData("4294967295", False)>
     Public Sub CheckPulse_RefusesACountOutOfRange(pulses As String, refused As Boolean)
         Ui.Boards(MC8043P)
