@@ -547,7 +547,9 @@ namespace SampleA
 		[STAThread]
 		static void Main() 
 		{
-			Application.Run(new Form1());
+			Form1 form = new Form1();
+			if(!form.IsDisposed)
+				Application.Run(form);
 		}
 		//-------------------------------------------------------------------
 		// ﾎﾞｰﾄﾞｵｰﾌﾟﾝ

@@ -979,7 +979,9 @@ namespace SampleF
 		[STAThread]
 		static void Main()
 		{
-			Application.Run(new Form1());
+			Form1 form = new Form1();
+			if(!form.IsDisposed)
+				Application.Run(form);
 		}
 
 		//--------------------------------------------------

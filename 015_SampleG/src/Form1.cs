@@ -888,7 +888,9 @@ namespace SampleG
 		{
 			// The constructor may call Close when the board cannot be opened. In that case only
 			// the error message box is seen.
-			Application.Run(new Form1());
+			Form1 form = new Form1();
+			if(!form.IsDisposed)
+				Application.Run(form);
 		}
 
 		private bool MC_Open(int No, bool IntrptFlg){

@@ -5,6 +5,7 @@
  * callbacks. */
 #define _GNU_SOURCE
 #include <dlfcn.h>
+#include <limits.h>
 #include <math.h>
 #include <pthread.h>
 #include <stdint.h>
@@ -16,16 +17,17 @@
 
 #define NB 16
 #define TWO_PI (2 * M_PI)
+#define EACH(axes) for (int k = 0; k < 4; k++) if ((axes) >> k & 1)
 
-typedef struct { double d[4], cx, cy, r, a0, sw, dur; int ai, aj, arc; } Seg;
+typedef struct { double d[4], cx, cy, r, a0, sw, dur; int ai, aj, arc, v; } Seg;
 typedef struct {
-    int par[NP], wr[4], pos, epoff, rr3, mv, dir, home, gen, v;   /* mv: 0 idle, 1 fixed, 2 continuous, 3 path */
+    int par[NP], wr[4], pos, epoff, rr3, mv, dir, home, gen, v, sb, fired;   /* mv: 0 idle, 1 fixed, 2 continuous, 3 path */
     long long tp, dist;
     double t0, pps;
 } Ax;
 typedef struct {
     Ax a[4];
-    int wr[8], ipmode, hlnum, hlv, chln, prun, pend, pgen, pv;
+    int wr[8], ipmode, hlnum, hlv, chln, prun, pend, pgen;
     Seg *seg;
     int nseg;
     double t0;
@@ -62,6 +64,39 @@ static double pps(int no, Ax *a, int v)
 
 static void free_ic(Ic *c) { free(c->seg); memset(c, 0, sizeof *c); }
 
+/* the other IC of a two-IC board */
+static Ic *other(Ic *c)
+{
+    for (int n = 0; n < NB; n++)
+        for (int i = 0; i < 2 && bd[n].nic == 2; i++) if (c == &bd[n].ic[i]) return &bd[n].ic[1 - i];
+    return NULL;
+}
+
+/* the chip that leads c: c's IPMode carries IP_SUB (0x400), the other chip's IP_MAIN (0x200) */
+static Ic *leader(Ic *c)
+{
+    Ic *o = (c->ipmode & 0x600) == 0x400 ? other(c) : NULL;
+    return o && o->ipmode & 0x200 ? o : NULL;
+}
+
+static double total(Ic *c) { double d = 0; for (int i = 0; i < c->nseg; i++) d += c->seg[i].dur; return d; }
+
+/* time into c's path at time t: a led chip has done the same share of its path as its leader,
+ * and nothing before the leader starts */
+static double elapsed(Ic *c, double t)
+{
+    Ic *m = leader(c);
+    return !m ? t - c->t0 : m->prun ? (t - m->t0) / total(m) * total(c) : 0;
+}
+
+/* the speed of the segment running at elapsed time el */
+static int path_v(Ic *c, double el)
+{
+    int i = 0;
+    for (double acc = c->seg[0].dur; i < c->nseg - 1 && el >= acc; acc += c->seg[++i].dur) ;
+    return c->seg[i].v;
+}
+
 /* axis offsets of the running path at elapsed time el; returns 1 when the path is over */
 static int path_at(Ic *c, double el, double off[4], int *chln)
 {
@@ -92,11 +127,14 @@ static void end_axis(Ax *a)
     if (a->wr[1] & 0x8000) a->rr3 |= 0x8000;   /* drive-end interrupt enabled: report it */
 }
 
-/* ends the path at time t with result pend (0x02 end, 0x21 stop, 0x22 user stop) */
+/* ends the path at time t with result pend (0x02 end, 0x21 stop, 0x22 user stop), and the path
+ * of the chip it leads */
 static void path_end(Ic *c, double t, int pend)
 {
     double off[4];
-    path_at(c, t - c->t0, off, &c->chln);
+    Ic *o = other(c);
+    if (o && o->prun && leader(o) == c) path_end(o, t, pend);
+    path_at(c, elapsed(c, t), off, &c->chln);
     for (int k = 0; k < 4; k++)
         if (c->a[k].mv == 3) { c->a[k].pos += lround(off[k]); end_axis(&c->a[k]); }
     c->prun = 0;
@@ -105,7 +143,7 @@ static void path_end(Ic *c, double t, int pend)
 
 static long long travelled(Ax *a, double t)
 {
-    long long n = (long long)((t - a->t0) * a->pps);
+    long long n = (long long)((t - a->t0) * a->pps + 1e-6);
     return a->mv == 1 && n > a->dist ? a->dist : n;
 }
 
@@ -114,19 +152,62 @@ static void stop_axis(Ax *a, double t)
     if (a->mv == 1 || a->mv == 2) { a->pos += a->dir * travelled(a, t); end_axis(a); }
 }
 
-/* brings the IC's counters up to now: ends finished drives and paths */
-static void update(Ic *c)
+static void drive(int no, Ic *c, int k, int dir, long long dist, int home, double t);
+
+/* sync events of a drive (SM6): the end of a fixed drive, CompP passed going up (bit 0), CompM
+ * passed going down (bit 2) */
+enum { E_END = 1, E_UP = 2, E_DOWN = 4 };
+
+/* the time of the axis' next event, and which it is */
+static double next_event(Ax *a, int *what)
 {
-    double t = now(), off[4];
-    for (int k = 0; k < 4; k++) {
+    long long n = a->mv == 1 ? a->dist : LLONG_MAX, m;
+    *what = a->mv == 1 ? E_END : 0;
+    if (a->mv != 1 && a->mv != 2) return HUGE_VAL;
+    if (a->dir > 0 && a->par[P_SM6] & 1 && !(a->fired & E_UP) && a->pos < a->par[P_COMPP]
+        && (m = (long long)a->par[P_COMPP] - a->pos) <= n) { n = m; *what = E_UP; }
+    if (a->dir < 0 && a->par[P_SM6] & 4 && !(a->fired & E_DOWN) && a->pos >= a->par[P_COMPM]
+        && (m = (long long)a->pos - a->par[P_COMPM] + 1) <= n) { n = m; *what = E_DOWN; }
+    return *what ? a->t0 + n / a->pps : HUGE_VAL;
+}
+
+/* the axis src is activated at time t: it runs its SM7 action, and with SM6 bit 13 or 14 the
+ * other axes of the IC run theirs (bit 0/1: fixed drive +/-, 4: decelerating stop, 6: save the
+ * position in the sync buffer, 10: the pulse count becomes WR7:WR6) */
+static void activate(int no, Ic *c, int src, double t)
+{
+    EACH(c->a[src].par[P_SM6] & 0x6000 ? 15 : 1 << src) {
         Ax *a = &c->a[k];
-        if (a->mv == 1 && (t - a->t0) * a->pps >= a->dist) {
+        int sm7 = a->par[P_SM7];
+        if (sm7 & 0x400) a->tp = (unsigned)c->wr[7] << 16 | (c->wr[6] & 0xFFFF);
+        if (sm7 & 0x40) a->sb = a->mv == 1 || a->mv == 2 ? a->pos + (int)(a->dir * travelled(a, t)) : a->pos;
+        if (sm7 & 0x10) stop_axis(a, t);
+        if (sm7 & 3) drive(no, c, k, sm7 & 1 ? 1 : -1, (uint32_t)a->tp, 0, t);
+    }
+}
+
+/* brings the IC's counters up to now: runs the events of its drives in their order, ends
+ * finished paths */
+static void update(int no, Ic *c)
+{
+    double t = now(), off[4], te, e;
+    for (;;) {
+        int k0 = 0, what = 0, w;
+        te = HUGE_VAL;
+        for (int k = 0; k < 4; k++) if ((e = next_event(&c->a[k], &w)) < te) { te = e; k0 = k; what = w; }
+        if (te > t) break;
+        Ax *a = &c->a[k0];
+        if (what == E_END) {
             a->pos += a->dir * a->dist;
             if (a->home) { a->pos = 0; a->epoff = 0; a->home = 0; }
             end_axis(a);
+            if (a->dist > 0 && a->par[P_SM6] & 0x20) activate(no, c, k0, te);   /* SM6 bit 5: drive end */
+        } else {
+            a->fired |= what;
+            activate(no, c, k0, te);
         }
     }
-    if (c->prun && path_at(c, t - c->t0, off, &c->chln)) path_end(c, t, 0x02);
+    if (c->prun && path_at(c, elapsed(c, t), off, &c->chln)) path_end(c, t, 0x02);
 }
 
 static int axpos(Ic *c, int k)
@@ -134,16 +215,15 @@ static int axpos(Ic *c, int k)
     Ax *a = &c->a[k];
     double off[4];
     int chln;
-    if (a->mv == 3) { path_at(c, now() - c->t0, off, &chln); return a->pos + (int)lround(off[k]); }
+    if (a->mv == 3) { path_at(c, elapsed(c, now()), off, &chln); return a->pos + (int)lround(off[k]); }
     return a->mv ? a->pos + (int)(a->dir * travelled(a, now())) : a->pos;
 }
 
 static int first(int axes) { for (int k = 0; k < 4; k++) if (axes >> k & 1) return k; return 0; }
 
 #define LOCKED_IC(no, ic, fail) Ic *c; pthread_mutex_lock(&mu); \
-    if (!(c = icp(no, ic))) { pthread_mutex_unlock(&mu); return fail; } update(c)
+    if (!(c = icp(no, ic))) { pthread_mutex_unlock(&mu); return fail; } update(no, c)
 #define UNLOCK(v) do { pthread_mutex_unlock(&mu); return v; } while (0)
-#define EACH(axes) for (int k = 0; k < 4; k++) if ((axes) >> k & 1)
 
 /* the device ID from MCX_BOARD_ID (default MC8043P); MC8080P, MC8082P and MC8581P have two ICs */
 static void setid(Board *b)
@@ -220,8 +300,8 @@ int m_rreg(int no, int ic, int reg, int axes)
 
 int m_readlp(int no, int ic, int axes) { LOCKED_IC(no, ic, 0); UNLOCK(axpos(c, first(axes))); }
 int m_readep(int no, int ic, int axes) { LOCKED_IC(no, ic, 0); UNLOCK(axpos(c, first(axes)) + c->a[first(axes)].epoff); }
-int m_readspeed(int no, int ic, int axes) { LOCKED_IC(no, ic, 0); Ax *a = &c->a[first(axes)]; UNLOCK(a->mv == 3 ? c->pv : a->mv ? a->v : 0); }
-int m_readsyncbuf(int no, int ic, int axes) { LOCKED_IC(no, ic, 0); (void)axes; UNLOCK(c->wr[7] << 16 | (c->wr[6] & 0xFFFF)); }
+int m_readspeed(int no, int ic, int axes) { LOCKED_IC(no, ic, 0); Ax *a = &c->a[first(axes)]; UNLOCK(a->mv == 3 ? path_v(c, elapsed(c, now())) : a->mv ? a->v : 0); }
+int m_readsyncbuf(int no, int ic, int axes) { LOCKED_IC(no, ic, 0); UNLOCK(c->a[first(axes)].sb); }
 
 int m_drivestatus(int no, int ic, int axes)
 {
@@ -241,7 +321,7 @@ static int waiting(Wait *w)
     Ic *c = icp(w->no, w->ic);
     int busy = 0;
     if (c) {
-        update(c);
+        update(w->no, c);
         busy = w->k >= 0 ? c->a[w->k].mv && c->a[w->k].gen == w->gen : c->prun && c->pgen == w->gen;
     }
     pthread_mutex_unlock(&mu);
@@ -311,40 +391,43 @@ static void spawn(Wait w)
 
 /* ---- drives ---- */
 
-static void drive(int no, Ic *c, int k, int dir, long long dist, int home)
+static void drive(int no, Ic *c, int k, int dir, long long dist, int home, double t)
 {
     Ax *a = &c->a[k];
-    double t = now();
     if (a->mv == 3) return;
     stop_axis(a, t);
     a->mv = dist < 0 ? 2 : 1;
     a->dir = dir;
     a->dist = dist;
     a->home = home;
+    a->fired = 0;
     a->gen = ++gens;
     a->v = a->par[P_V];
     a->t0 = t;
     a->pps = pps(no, a, a->v);
 }
 
-/* drive commands of both sets: MC8000P 0x20-0x27 and 0x62, MC8500P 0x50-0x57 and 0x5A */
+/* drive commands of both sets: MC8000P 0x20-0x27 and 0x62 (pulse counts unsigned 32-bit),
+ * MC8500P 0x50-0x57 and 0x5A (signed) */
 void m_command(int no, int ic, int axes, int cmd)
 {
     LOCKED_IC(no, ic, );
     c->wr[0] = cmd;
     EACH(axes) {
         Ax *a = &c->a[k];
-        long long tp = a->tp, n = llabs(tp);
+        long long tp = a->tp, n = llabs(tp), u = (uint32_t)tp;
         int s = tp < 0 ? -1 : 1, gen = a->gen, lp = axpos(c, k);
+        double t = now();
         switch (cmd) {
-        case 0x20: drive(no, c, k, 1, n, 0); break;
-        case 0x21: drive(no, c, k, -1, n, 0); break;
-        case 0x50: drive(no, c, k, s, n, 0); break;
-        case 0x51: drive(no, c, k, -s, n, 0); break;
-        case 0x54: drive(no, c, k, tp < lp ? -1 : 1, llabs(tp - lp), 0); break;
-        case 0x22: case 0x52: drive(no, c, k, 1, -1, 0); break;
-        case 0x23: case 0x53: drive(no, c, k, -1, -1, 0); break;
-        case 0x62: case 0x5A: drive(no, c, k, -1, n, 1); break;   /* home search: ends at 0 */
+        case 0x20: drive(no, c, k, 1, u, 0, t); break;
+        case 0x21: drive(no, c, k, -1, u, 0, t); break;
+        case 0x50: drive(no, c, k, s, n, 0, t); break;
+        case 0x51: drive(no, c, k, -s, n, 0, t); break;
+        case 0x54: drive(no, c, k, tp < lp ? -1 : 1, llabs(tp - lp), 0, t); break;
+        case 0x22: case 0x52: drive(no, c, k, 1, -1, 0, t); break;
+        case 0x23: case 0x53: drive(no, c, k, -1, -1, 0, t); break;
+        case 0x62: drive(no, c, k, -1, u, 1, t); break;   /* home search: ends at 0 */
+        case 0x5A: drive(no, c, k, -1, n, 1, t); break;
         case 0x26: case 0x27: case 0x56: case 0x57:
             if (a->mv == 3) path_end(c, now(), 0x21); else stop_axis(a, now());
             break;
@@ -384,7 +467,7 @@ static void seg_arc(Seg *s, int i, int j, double cx, double cy, double ex, doubl
     seg_len(s, s->r * sw, p);
 }
 
-static void path_start(Ic *c, Seg *s, int n, int v, int append)
+static void path_start(Ic *c, Seg *s, int n, int append)
 {
     double t = now();
     if (!(append && c->prun)) {
@@ -400,7 +483,6 @@ static void path_start(Ic *c, Seg *s, int n, int v, int append)
     c->seg = realloc(c->seg, (c->nseg + n) * sizeof *s);
     memcpy(c->seg + c->nseg, s, n * sizeof *s);
     c->nseg += n;
-    c->pv = v;
     for (int i = 0; i < n; i++)
         for (int k = 0; k < 4; k++)
             if ((s[i].d[k] != 0 || (s[i].arc && (k == s[i].ai || k == s[i].aj))) && c->a[k].mv != 3) {
@@ -411,9 +493,9 @@ static void path_start(Ic *c, Seg *s, int n, int v, int append)
 }
 
 /* runs a path to its end (hwnd NO_HWND) or returns at once and posts msg when it ends */
-static int path_run(int hwnd, int no, int ic, Ic *c, Seg *s, int n, int v, int base, int msg)
+static int path_run(int hwnd, int no, int ic, Ic *c, Seg *s, int n, int base, int msg)
 {
-    path_start(c, s, n, v, 0);
+    path_start(c, s, n, 0);
     free(s);
     Wait w = { no, ic, -1, c->pgen, hwnd, msg, base, domain() };
     if (hwnd != NO_HWND) { spawn(w); UNLOCK(base + 0x01); }
@@ -435,9 +517,10 @@ int m_bp(int hwnd, int no, int ic, const short *d, int nax, int cnt, int ipaxis)
     Seg *s = calloc(cnt, sizeof *s);
     for (int i = 0; i < cnt; i++, d += 2 * nax) {
         for (int j = 0; j < nax; j++) s[i].d[ipaxis >> 2 * j & 3] += popc(d[2 * j]) - popc(d[2 * j + 1]);
-        s[i].dur = 16 / pps(no, a1, a1->par[P_V]);   /* 16 pulse periods per record */
+        s[i].v = a1->par[P_V];
+        s[i].dur = 16 / pps(no, a1, s[i].v);   /* 16 pulse periods per record */
     }
-    return path_run(hwnd, no, ic, c, s, cnt, a1->par[P_V], 0x100, 0x401);
+    return path_run(hwnd, no, ic, c, s, cnt, 0x100, 0x401);
 }
 
 int m_cip(int hwnd, int no, int ic, const void *d, int nax, int cnt, int ipaxis, int spdchg)
@@ -463,17 +546,17 @@ int m_cip(int hwnd, int no, int ic, const void *d, int nax, int cnt, int ipaxis,
         }
         if (cmd < 0x30 || cmd > 0x33 || cmd == 0x31) { free(s); UNLOCK(0x215); }
         if (spdchg && sp) v = sp;
-        double p = pps(no, a1, v);
+        double p = pps(no, a1, s[i].v = v);
         if (s[i].arc) s[i].dur /= p; else seg_line(&s[i], p);
     }
-    return path_run(hwnd, no, ic, c, s, cnt, v, 0x200, 0x402);
+    return path_run(hwnd, no, ic, c, s, cnt, 0x200, 0x402);
 }
 
 static void helix(int no, Ic *c, Seg *s, int mask, int speed, int cx, int cy, int ex, int ey, int ccw, int turns)
 {
     int i = first(mask), j = first(mask & ~(1 << i));
     seg_arc(s, i, j, cx, cy, ex, ey, ccw, turns, 1);
-    s->dur /= pps(no, &c->a[i], speed);
+    s->dur /= pps(no, &c->a[i], s->v = speed);
 }
 
 int m_hlexec(int no, int ic, const DataHl *h)
@@ -486,7 +569,7 @@ int m_hlexec(int no, int ic, const DataHl *h)
     helix(no, c, &s, 3, h->speed, h->cx, h->cy, h->ex, h->ey, h->dir == 1, h->num);
     c->hlnum = h->num;
     c->hlv = (int)lround(s.r * fabs(s.sw));
-    path_start(c, &s, 1, h->speed, 0);
+    path_start(c, &s, 1, 0);
     UNLOCK(0x301);
 }
 
@@ -498,7 +581,7 @@ void m_command_ip(int no, int ic, int cmd)
     Seg s = { 0 };
     EACH(mask) s.d[k] = c->a[k].tp;
     c->wr[0] = cmd;
-    if (cmd >= 0x60 && cmd <= 0x63) seg_line(&s, pps(no, &c->a[k0], v));
+    if (cmd >= 0x60 && cmd <= 0x63) seg_line(&s, pps(no, &c->a[k0], s.v = v));
     else if (cmd >= 0x64 && cmd <= 0x6C) {
         int i = k0, j = first(mask & ~(1 << i));
         EACH(mask) if (k != i && k != j && cmd < 0x69) s.d[k] = 0;
@@ -506,7 +589,7 @@ void m_command_ip(int no, int ic, int cmd)
               cmd == 0x65 || cmd == 0x6A || cmd == 0x6C, cmd >= 0x69 ? c->hlnum : 0);
         if (cmd >= 0x6B) { c->hlv = (int)lround(s.r * fabs(s.sw)); UNLOCK(); }   /* helical pre-calculation */
     } else UNLOCK();
-    path_start(c, &s, 1, v, 1);
+    path_start(c, &s, 1, 1);
     UNLOCK();
 }
 

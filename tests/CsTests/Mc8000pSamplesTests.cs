@@ -65,21 +65,21 @@ namespace CsTests
             finally { f.Close(); }
         }
 
+        /// <summary>An MC8043P takes pulse counts up to 4294967295: the drive runs on until Stop.</summary>
         [Fact]
         public void SampleA_Stop_StopsRunningDrive()
         {
-            var f = Start(MC8080P, () => new SampleA.Form1());
+            var f = Start(MC8043P, () => new SampleA.Form1());
             try
             {
-                C<TextBox>(f, "IDC_EDIT_PULSE_A").Text = "1000000";
+                C<TextBox>(f, "IDC_EDIT_PULSE_A").Text = "4294967290";
                 Press(f, "BTN_DRV_PLS_A");
-                Assert.True(Ui.PumpUntil(() => int.Parse(Text(f, "LBL_LP_A")) > 0));
+                Assert.True(Ui.PumpUntil(() => int.Parse(Text(f, "LBL_LP_A")) > 1000));
                 Press(f, "BTN_STOP_A");
                 Ui.Pump(300);
                 string stopped = Text(f, "LBL_LP_A");
                 Ui.Pump(300);
                 Assert.Equal(stopped, Text(f, "LBL_LP_A"));
-                Assert.True(int.Parse(stopped) < 1000000);
             }
             finally { f.Close(); }
         }
@@ -128,6 +128,20 @@ namespace CsTests
             finally { f.Close(); }
         }
 
+        /// <summary>With no board the constructor shows its box and closes the form; Main then returns.</summary>
+        [Theory]
+        [InlineData(typeof(SampleA.Form1))]
+        [InlineData(typeof(SampleF.Form1))]
+        [InlineData(typeof(SampleG.Form1))]
+        public void Main_WithoutBoard_ReturnsAfterTheBox(Type form)
+        {
+            Ui.Boards(MC8043P, 0);
+            Ui.Pump(1);
+            Ui.Messages.Clear();
+            form.GetMethod("Main", BindingFlags.Static | BindingFlags.NonPublic).Invoke(null, null);
+            Assert.Equal(new[] { "ボードをオープンできません！" }, Ui.Messages);
+        }
+
         // ---------------- 013 SampleB ----------------
 
         [Fact]
@@ -137,8 +151,11 @@ namespace CsTests
             try
             {
                 Press(f, "BTN_DRV_PLS_A");
+                Assert.True(Ui.PumpUntil(() => int.Parse(Text(f, "LBL_LP_A")) > 0));
+                Assert.Empty(Ui.Messages);   // no interrupt before the drive has ended
                 Assert.True(Shows(f, "LBL_LP_A", "10000", 5000));
-                Assert.True(Said("割込み発生！ ボード番号 = 0\r\nX軸RR3 = 0x"));
+                Assert.True(Said("割込み発生！"));
+                Assert.Equal(new[] { "割込み発生！ ボード番号 = 0\r\nX軸RR3 = 0x8000" }, Ui.Messages);
             }
             finally { f.Close(); }
         }
@@ -150,8 +167,11 @@ namespace CsTests
             try
             {
                 Press(f, "BTN_DRV_MNS_B");
+                Assert.True(Ui.PumpUntil(() => int.Parse(Text(f, "LBL_LP_B")) < 0));
+                Assert.Empty(Ui.Messages);
                 Assert.True(Shows(f, "LBL_LP_B", "-10000", 5000));
-                Assert.True(Said("X軸RR3 ( IC-B ) = 0x"));
+                Assert.True(Said("割込み発生！"));
+                Assert.Equal(new[] { "割込み発生！ ボード番号 = 0\r\nX軸RR3 ( IC-A ) = 0x0000\r\nX軸RR3 ( IC-B ) = 0x8000" }, Ui.Messages);
                 Assert.Equal("0", Text(f, "LBL_LP_A"));
             }
             finally { f.Close(); }
@@ -193,7 +213,7 @@ namespace CsTests
         // ---------------- 014 SampleF ----------------
 
         /// <summary>
-        /// Each run button: its data end point on X, Y, Z (the counters start at 0 after the open).
+        /// Each run button moves the counters and ends at its data end point on X, Y, Z (the counters start at 0 after the open).
         /// BP: plus bits less minus bits per axis; CIP: the sum of the relative end points.
         /// </summary>
         [Theory]
@@ -215,8 +235,10 @@ namespace CsTests
             try
             {
                 MC8000P.Nmc_Range(0, 0, AXIS.ALL, 8000);   // 100 times the sample's speed: short runs
+                bool moved = false;
                 Press(f, button);
-                Assert.True(Said("正常終了", 10000));
+                Assert.True(Ui.PumpUntil(() => (moved |= Text(f, "IDC_STATIC_X_LP") != "0" || Text(f, "IDC_STATIC_Y_LP") != "0")
+                                               && Ui.Messages.Any(m => m.Contains("正常終了")), 10000));
                 Assert.True(Shows(f, "IDC_STATIC_X_LP", x.ToString()));
                 Assert.True(Shows(f, "IDC_STATIC_Y_LP", y.ToString()));
                 Assert.True(Shows(f, "IDC_STATIC_Z_LP", z.ToString()));

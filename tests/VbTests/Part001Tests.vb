@@ -48,9 +48,9 @@ Public Class Part001Tests
         End Try
     End Sub
 
-    ''' <summary>Each run, on a worker thread or in the background, ends with the success text and
-    ''' the counters at the end point its data gives (BP: plus bits less minus bits; CIP: sum of
-    ''' the segments).</summary>
+    ''' <summary>Each run, on a worker thread or in the background, moves the counters and ends with
+    ''' the success text and the counters at the end point its data gives (BP: plus bits less minus
+    ''' bits; CIP: sum of the segments).</summary>
     <Theory>
     <InlineData("Cmd_2BP_1", "0,0,0")>
     <InlineData("Cmd_2BP_BG_1", "0,0,0")>
@@ -67,9 +67,14 @@ Public Class Part001Tests
     Public Sub Run_EndsAtTheEndPointOfItsData(button As String, endPoint As String)
         Dim f = StartFast()
         Try
+            Dim moved = False
             CType(f.Controls.Find(button, True)(0), Button).PerformClick()
-            Assert.True(Ui.PumpUntil(Function() Ui.Messages.Count > 0, 30000))
+            Assert.True(Ui.PumpUntil(Function()
+                                         moved = moved OrElse Counters(f) <> "0,0,0"
+                                         Return Ui.Messages.Count > 0
+                                     End Function, 30000))
             Ui.PumpUntil(Function() Counters(f) = endPoint, 1000)
+            Assert.True(moved)
             Assert.Equal({"正常終了"}, Ui.Messages)
             Assert.Equal(endPoint, Counters(f))
         Finally
@@ -92,13 +97,15 @@ Public Class Part001Tests
         End Try
     End Sub
 
+    ''' <summary>CIP 2-axis ① runs its segments at 200, 300, 300, 150: the speed shown is the running segment's.</summary>
     <Fact>
     Public Sub Timer_ShowsDriveBitsSpeedAndPositionDuringRun()
         Dim f = Start()
         Try
-            f.Cmd_2CIP_2.PerformClick()
+            f.Cmd_2CIP_1.PerformClick()
             Assert.True(Ui.PumpUntil(Function() f.LABEL_RR0.Text = "○○○○○○●●　○○○○○○●●", 5000))
-            Assert.True(Ui.PumpUntil(Function() f.LABEL_X_SPD.Text <> "0" AndAlso f.LABEL_X_LP.Text <> "0", 5000))
+            Assert.True(Ui.PumpUntil(Function() f.LABEL_X_SPD.Text = "200" AndAlso f.LABEL_X_LP.Text <> "0", 5000))
+            Assert.True(Ui.PumpUntil(Function() f.LABEL_X_SPD.Text = "300", 5000))
             Assert.Equal("0", f.LABEL_Z_SPD.Text)
             f.Cmd_IP_Stop.PerformClick()
             Ui.PumpUntil(Function() Ui.Messages.Count > 0, 5000)

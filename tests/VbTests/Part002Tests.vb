@@ -23,25 +23,66 @@ Public Class Part002Tests
             f.COMMAND_BUTTON_CLEAR.Enabled AndAlso Not f.COMMAND_BUTTON_STOP.Enabled
     End Function
 
-    ' Signs of the X, Y, Z counters each example's drives give (a drive the device would start or
-    ' stop on its own sync signal is not simulated).
     <Theory>
-    <InlineData(1, 0, 1, 0)>
-    <InlineData(2, -1, 1, 1)>
-    <InlineData(3, 1, 1, 1)>
-    <InlineData(4, 1, 0, 0)>
-    Public Sub FormH_Example_StartsItsDrives(example As Integer, x As Integer, y As Integer, z As Integer)
+    <InlineData(1)>
+    <InlineData(2)>
+    <InlineData(3)>
+    <InlineData(4)>
+    Public Sub FormH_Example_DoesWhatItsLabelSays(example As Integer)
         Dim f = OpenH()
         Try
             Dim run = {f.COMMAND_BUTTON_EXP1_RUN, f.COMMAND_BUTTON_EXP2_RUN, f.COMMAND_BUTTON_EXP3_RUN, f.COMMAND_BUTTON_EXP4_RUN}(example - 1)
-            run.PerformClick()
-            Assert.False(run.Enabled OrElse f.COMMAND_BUTTON_CLEAR.Enabled)
-            Assert.True(f.COMMAND_BUTTON_STOP.Enabled)
-            Assert.True(Ui.PumpUntil(Function() Math.Abs(Lp(f)(0)) + Math.Abs(Lp(f)(1)) + Math.Abs(Lp(f)(2)) > 1000))
-            Assert.Equal({x, y, z, 0}, Lp(f).Select(Function(v) Math.Sign(v)).ToArray())
+            RunSyncExample(f, example, Sub()
+                                           Assert.False(run.Enabled OrElse f.COMMAND_BUTTON_CLEAR.Enabled)
+                                           Assert.True(f.COMMAND_BUTTON_STOP.Enabled)
+                                       End Sub)
         Finally
             f.Close()
         End Try
+    End Sub
+
+    ''' <summary>The position counters (LP) or sync buffers (SB) that FormH and MC_SampleI.Form1 show, X to U.</summary>
+    Private Shared Function Shown(f As Form, kind As String) As Integer()
+        Return {"X", "Y", "Z", "U"}.Select(Function(a) CInt(f.Controls.Find("LABEL_" & a & "_" & kind, True)(0).Text)).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Runs a synchronous-action example of FormH or MC_SampleI.Form1 (the same values and labels)
+    ''' and checks through the counters what its label says; started runs right after the click.
+    ''' </summary>
+    Friend Shared Sub RunSyncExample(f As Form, example As Integer, Optional started As Action = Nothing)
+        Dim button = Function(name As String) CType(f.Controls.Find(name, True)(0), Button)
+        button("COMMAND_BUTTON_EXP" & example & "_RUN").PerformClick()
+        started?.Invoke()
+        Select Case example
+            Case 1   ' Y passes 15000: Z's 10000-pulse + drive starts
+                Dim yAtZStart = -1
+                Assert.True(Ui.PumpUntil(Function()
+                                             Dim v = Shown(f, "LP")
+                                             If yAtZStart < 0 AndAlso v(2) > 0 Then yAtZStart = v(1)
+                                             Return v(1) = 50000 AndAlso v(2) = 10000
+                                         End Function))
+                Assert.InRange(yAtZStart, 14900, 20000)
+            Case 2   ' X passes -320000: Y and Z stop there, X runs on to -500000
+                Assert.True(Ui.PumpUntil(Function() Shown(f, "LP")(0) = -500000, 20000))
+                Assert.InRange(Shown(f, "LP")(1), 320000, 321000)
+                Assert.InRange(Shown(f, "LP")(2), 320000, 321000)
+            Case 3   ' X, Y, Z run +; XIN3 never falls here, so nothing is saved
+                Assert.True(Ui.PumpUntil(Function() Shown(f, "LP").Take(3).All(Function(v) v > 1000)))
+            Case 4   ' after its 15000 pulses X runs 5000-pulse - drives one after another until Stop
+                Dim peak = 0
+                Assert.True(Ui.PumpUntil(Function()
+                                             peak = Math.Max(peak, Shown(f, "LP")(0))
+                                             Return Shown(f, "LP")(0) <= -10000
+                                         End Function))
+                Assert.InRange(peak, 14000, 15000)
+                button("COMMAND_BUTTON_STOP").PerformClick()
+                Ui.Pump(50)
+                Dim stopped = Shown(f, "LP")(0)
+                Ui.Pump(200)
+                Assert.Equal(stopped, Shown(f, "LP")(0))
+        End Select
+        Assert.Equal({0, 0, 0, 0}, Shown(f, "SB"))
     End Sub
 
     <Fact>
@@ -70,19 +111,6 @@ Public Class Part002Tests
             f.COMMAND_BUTTON_STOP.PerformClick()
             f.COMMAND_BUTTON_CLEAR.PerformClick()
             Assert.True(Ui.PumpUntil(Function() Lp(f).All(Function(v) v = 0)))
-        Finally
-            f.Close()
-        End Try
-    End Sub
-
-    ' The timer shows each axis's position counter and sync buffer (example 4 writes 5000 to WR6).
-    <Fact>
-    Public Sub FormH_Timer_ShowsCountersAndSyncBuffers()
-        Dim f = OpenH()
-        Try
-            f.COMMAND_BUTTON_EXP4_RUN.PerformClick()
-            Assert.True(Ui.PumpUntil(Function() f.LABEL_X_LP.Text = "15000"))
-            Assert.Equal({"5000", "5000", "5000", "5000"}, {f.LABEL_X_SB.Text, f.LABEL_Y_SB.Text, f.LABEL_Z_SB.Text, f.LABEL_U_SB.Text})
         Finally
             f.Close()
         End Try

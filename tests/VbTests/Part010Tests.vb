@@ -6,7 +6,7 @@ Public Class Part010Tests
         Return CInt(label.Text)
     End Function
 
-    ''' <summary>Each run, from its thread button or its BG button, reports 正常終了 and ends at the end point of its data.</summary>
+    ''' <summary>Each run, from its thread button or its BG button, moves the counters, reports 正常終了 and ends at the end point of its data.</summary>
     <Theory>
     <InlineData("Cmd_2BP_1", 0, 0, 0)>
     <InlineData("Cmd_2BP_BG_1", 0, 0, 0)>
@@ -24,11 +24,16 @@ Public Class Part010Tests
         Ui.Boards(&HA0A2)
         Dim f = Ui.Open(New MC_SampleG.Form1())
         Try
-            Board.Nmc_Range(0, 15, 8000)   ' 100 times the speeds the runs set, so that each ends within the test
+            Board.Nmc_Range(0, 15, 80000)   ' 10 times the speeds the runs set, so that each ends within the test
             Board.Nmc_Lp(0, 15, 5)
+            Dim moved = False
             CType(CallByName(f, button, CallType.Get), Button).PerformClick()
-            Assert.True(Ui.PumpUntil(Function() Ui.Messages.Count > 0), "the run reports")
+            Assert.True(Ui.PumpUntil(Function()
+                                         moved = moved OrElse Lp(f.LABEL_X_LP) <> 5 OrElse Lp(f.LABEL_Y_LP) <> 5
+                                         Return Ui.Messages.Count > 0
+                                     End Function, 30000), "the run reports")
             Ui.Pump(100)
+            Assert.True(moved)
             Assert.Equal({"正常終了"}, Ui.Messages)
             Assert.Equal({5 + x, 5 + y, 5 + z, 5}, {Lp(f.LABEL_X_LP), Lp(f.LABEL_Y_LP), Lp(f.LABEL_Z_LP), Lp(f.LABEL_U_LP)})
         Finally

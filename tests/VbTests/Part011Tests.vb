@@ -32,21 +32,15 @@ Public Class Part011Tests
     End Sub
 
     <Theory>
-    <InlineData(2, 1)>
-    <InlineData(2, 2)>
-    <InlineData(3, 1)>
-    <InlineData(4, 1)>
-    Public Sub SampleI_Examples2To4_StartTheirDrives(example As Integer, axis As Integer)
+    <InlineData(1)>
+    <InlineData(2)>
+    <InlineData(3)>
+    <InlineData(4)>
+    Public Sub SampleI_Example_DoesWhatItsLabelSays(example As Integer)
         Ui.Boards(&HA0A2)
         Dim f = Ui.Open(New SampleI.Form1())
         Try
-            Dim run = {f.COMMAND_BUTTON_EXP2_RUN, f.COMMAND_BUTTON_EXP3_RUN, f.COMMAND_BUTTON_EXP4_RUN}(example - 2)
-            Dim counter = If(axis = 1, f.LABEL_X_LP, f.LABEL_Y_LP)
-            run.PerformClick()
-            Assert.True(Ui.PumpUntil(Function() counter.Text <> "0"), "the counter moves")
-            ' example 2 drives X in the minus direction, Y and Z continuously plus
-            Assert.Equal(example = 2 AndAlso axis = 1, Lp(counter) < 0)
-            f.COMMAND_BUTTON_STOP.PerformClick()
+            Part002Tests.RunSyncExample(f, example)
         Finally
             f.Close()
         End Try
@@ -97,18 +91,21 @@ Public Class Part011Tests
         End Try
     End Sub
 
+    ''' <summary>Stop commands IC_A only; IC_B, which follows IC_A's run share for share, stops with it.</summary>
     <Fact>
-    Public Sub FormI_Stop_EndsTheMainChipsDrive()
+    Public Sub FormI_Stop_EndsTheRunOfBothChips()
         Ui.Boards(MC8581P)
         Dim f = Ui.Open(New FormI())
         Try
-            VBSampleK.MC8000P_DLL.Nmc_Speed(0, 0, 1, 100)
-            VBSampleK.MC8000P_DLL.Nmc_Pulse_VB(0, 0, 1, 100000)
-            VBSampleK.MC8000P_DLL.Nmc_Command(0, 0, 1, &H50)
-            Assert.True(Ui.PumpUntil(Function() f.Label_X_LP_A.Text <> "" AndAlso Lp(f.Label_X_LP_A) > 0))
+            f.Cmd_BUTTON_MLT_RUN.PerformClick()
+            Assert.True(Ui.PumpUntil(Function() f.Label_X_LP_A.Text <> "" AndAlso Lp(f.Label_X_LP_A) > 200))
             f.CmdStop.PerformClick()
-            Assert.True(Ui.PumpUntil(Function() (VBSampleK.MC8000P_DLL.Nmc_ReadReg0(0, 0) And 1) = 0))
-            Assert.InRange(Lp(f.Label_X_LP_A), 1, 99999)
+            Ui.Pump(100)
+            Dim stopped = {Lp(f.Label_X_LP_A), Lp(f.Label_Y_LP_B)}
+            Ui.Pump(300)
+            Assert.Equal(stopped, {Lp(f.Label_X_LP_A), Lp(f.Label_Y_LP_B)})
+            Assert.InRange(stopped(0), 201, 1999)
+            Assert.InRange(stopped(1) * 2 - stopped(0) * 5, -10, 10)   ' IC_B's Y has done the share of 5000 that IC_A's X has done of 2000
         Finally
             f.Close()
         End Try

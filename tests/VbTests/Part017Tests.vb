@@ -37,18 +37,21 @@ Public Class Part017Tests
     End Sub
 
     ''' <summary>
-    ''' The three examples differ only in the DATA_HL they pass; example 3 (one turn, X, Y, Z and U)
-    ''' runs 63 s on the stand-in at the 1000 pps it sets.
+    ''' The three examples differ only in the DATA_HL they pass; at the 1000 pps they set the
+    ''' stand-in runs example 1 in 35 s, example 3 (one turn, X, Y, Z and U) in 63 s.
     ''' </summary>
-    <Fact>
-    Public Sub Example3_DrivesToItsEndPoint()
+    <Theory>
+    <InlineData(1, "-3490,19371,3000,0")>
+    <InlineData(3, "0,0,3000,400")>
+    Public Sub Example_DrivesToItsEndPoint(example As Integer, endPoint As String)
         Ui.Boards(MC8541P)
         Dim f = Ui.Open(New FormJ())
         Try
-            f.Cmd_EXP3_RUN.PerformClick()
+            Dim run = If(example = 1, f.Cmd_EXP1_RUN, f.Cmd_EXP3_RUN)
+            run.PerformClick()
             Assert.Empty(Ui.Messages)
-            Assert.False(f.Cmd_EXP3_RUN.Enabled)
-            Assert.True(Ui.PumpUntil(Function() f.Cmd_EXP3_RUN.Enabled AndAlso Counters(f) = "0,0,3000,400", 70000), Counters(f))
+            Assert.False(run.Enabled)
+            Assert.True(Ui.PumpUntil(Function() run.Enabled AndAlso Counters(f) = endPoint, 70000), Counters(f))
         Finally
             f.Close()
         End Try
