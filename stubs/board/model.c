@@ -152,6 +152,18 @@ static void stop_axis(Ax *a, double t)
     if (a->mv == 1 || a->mv == 2) { a->pos += a->dir * travelled(a, t); end_axis(a); }
 }
 
+/* the position of axis k at time t */
+static int axpos_at(Ic *c, int k, double t)
+{
+    Ax *a = &c->a[k];
+    double off[4];
+    int chln;
+    if (a->mv == 3) { path_at(c, elapsed(c, t), off, &chln); return a->pos + (int)lround(off[k]); }
+    return a->mv ? a->pos + (int)(a->dir * travelled(a, t)) : a->pos;
+}
+
+static int axpos(Ic *c, int k) { return axpos_at(c, k, now()); }
+
 static void drive(int no, Ic *c, int k, int dir, long long dist, int home, double t);
 
 /* sync events of a drive (SM6): the end of a fixed drive, CompP passed going up (bit 0), CompM
@@ -180,7 +192,7 @@ static void activate(int no, Ic *c, int src, double t)
         Ax *a = &c->a[k];
         int sm7 = a->par[P_SM7];
         if (sm7 & 0x400) a->tp = (unsigned)c->wr[7] << 16 | (c->wr[6] & 0xFFFF);
-        if (sm7 & 0x40) a->sb = a->mv == 1 || a->mv == 2 ? a->pos + (int)(a->dir * travelled(a, t)) : a->pos;
+        if (sm7 & 0x40) a->sb = axpos_at(c, k, t);
         if (sm7 & 0x10) stop_axis(a, t);
         if (sm7 & 3) drive(no, c, k, sm7 & 1 ? 1 : -1, (uint32_t)a->tp, 0, t);
     }
@@ -208,15 +220,6 @@ static void update(int no, Ic *c)
         }
     }
     if (c->prun && path_at(c, elapsed(c, t), off, &c->chln)) path_end(c, t, 0x02);
-}
-
-static int axpos(Ic *c, int k)
-{
-    Ax *a = &c->a[k];
-    double off[4];
-    int chln;
-    if (a->mv == 3) { path_at(c, elapsed(c, now()), off, &chln); return a->pos + (int)lround(off[k]); }
-    return a->mv ? a->pos + (int)(a->dir * travelled(a, now())) : a->pos;
 }
 
 static int first(int axes) { for (int k = 0; k < 4; k++) if (axes >> k & 1) return k; return 0; }
@@ -412,12 +415,12 @@ static void drive(int no, Ic *c, int k, int dir, long long dist, int home, doubl
 void m_command(int no, int ic, int axes, int cmd)
 {
     LOCKED_IC(no, ic, );
+    double t = now();
     c->wr[0] = cmd;
     EACH(axes) {
         Ax *a = &c->a[k];
         long long tp = a->tp, n = llabs(tp), u = (uint32_t)tp;
-        int s = tp < 0 ? -1 : 1, gen = a->gen, lp = axpos(c, k);
-        double t = now();
+        int s = tp < 0 ? -1 : 1, gen = a->gen, lp = axpos_at(c, k, t);
         switch (cmd) {
         case 0x20: drive(no, c, k, 1, u, 0, t); break;
         case 0x21: drive(no, c, k, -1, u, 0, t); break;
@@ -429,7 +432,7 @@ void m_command(int no, int ic, int axes, int cmd)
         case 0x62: drive(no, c, k, -1, u, 1, t); break;   /* home search: ends at 0 */
         case 0x5A: drive(no, c, k, -1, n, 1, t); break;
         case 0x26: case 0x27: case 0x56: case 0x57:
-            if (a->mv == 3) path_end(c, now(), 0x21); else stop_axis(a, now());
+            if (a->mv == 3) path_end(c, t, 0x21); else stop_axis(a, t);
             break;
         }
         if (a->gen != gen && (a->wr[1] & 0x8000) && bd[no].cb) spawn((Wait){ no, ic, k, a->gen, 0, 0, 0, NULL });

@@ -72,8 +72,9 @@ Public Class Part002Tests
             Case 4   ' after its 15000 pulses X runs 5000-pulse - drives one after another until Stop
                 Dim peak = 0
                 Assert.True(Ui.PumpUntil(Function()
-                                             peak = Math.Max(peak, Shown(f, "LP")(0))
-                                             Return Shown(f, "LP")(0) <= -10000
+                                             Dim x = Shown(f, "LP")(0)
+                                             peak = Math.Max(peak, x)
+                                             Return x <= -10000
                                          End Function))
                 Assert.InRange(peak, 14000, 15000)
                 button("COMMAND_BUTTON_STOP").PerformClick()
