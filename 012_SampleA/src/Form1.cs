@@ -1033,11 +1033,11 @@ namespace SampleA
 			{
 				case (int)eIC_NAME.MC8100:
 					// This is 2^28 - 1, the largest pulse count accepted for the MC8100.
-					pulse = 268435455;
+					pulse = (uint)MaxValue.MCX304;
 					break;
 					
 				case (int)eIC_NAME.MC8100LA:
-					pulse = uint.MaxValue;
+					pulse = (uint)MaxValue.MCX314As;
 					break;
 					
 				default:

@@ -59,9 +59,9 @@ namespace SampleB
 		/// </summary>
 		private _BD_INFO[] gBdInfo = new _BD_INFO[SUPPORT_BD_CNT]
 		{
-			new _BD_INFO(0xA0A2, "MC8043P", 1, 1),	// MC8043P
-			new _BD_INFO(0xA07D, "MC8080P", 0, 2),	// MC8080P
-			new _BD_INFO(0xA0D0, "MC8082P", 0, 2),	// MC8082P
+			new _BD_INFO(0xA0A2, "MC8043P", (int)eIC_NAME.MC8100LA, 1),	// MC8043P
+			new _BD_INFO(0xA07D, "MC8080P", (int)eIC_NAME.MC8100, 2),	// MC8080P
+			new _BD_INFO(0xA0D0, "MC8082P", (int)eIC_NAME.MC8100, 2),	// MC8082P
 		};
 
 		// ***** メッセージの遅延実行用のデリゲート *****

@@ -118,9 +118,9 @@ namespace SampleF
 
 		// ボード情報 テーブル
 		_BD_INFO[] gBdInfo = {
-								new _BD_INFO( 0xa0a2, "MC8043P",  1, 1 ),
-								new _BD_INFO( 0xa07d, "MC8080P",  0, 2 ),
-								new _BD_INFO( 0xa0d0, "MC8082P",  0, 2 )	};
+								new _BD_INFO( 0xa0a2, "MC8043P",  (int)eIC_NAME.MC8100LA, 1 ),
+								new _BD_INFO( 0xa07d, "MC8080P",  (int)eIC_NAME.MC8100, 2 ),
+								new _BD_INFO( 0xa0d0, "MC8082P",  (int)eIC_NAME.MC8100, 2 )	};
 
 		//--------------------------------------------------
 		// ＢＧ補間処理用パラメータ
@@ -174,7 +174,7 @@ namespace SampleF
 				//--------------------------------------------------
 				// このボードには補間機能がありません。
 				//--------------------------------------------------
-				if (gIcName != 1)
+				if (gIcName != (int)eIC_NAME.MC8100LA)
 				{
 					MessageBox.Show(this, "このボードは " + gBoardName + " です。補間機能がありません。" + "\r\n"
 							+ "サンプルプログラムを終了して下さい。",
@@ -1413,7 +1413,7 @@ namespace SampleF
 		private void CIP2Exec_1()
 		{
 			Nmc_Status Status;
-			bool PosDirFlg = true;				// true:+方向, false:-方向
+			bool SpdChgFlg = true;				// true: each segment runs at its own speed, false: at the set speed
 			bool RetractFlg = false;			// true:リトラクトあり, false:リトラクトなし
 			int IpAxis = MakeIpAxis(0, 1);		// 補間対象軸：１軸(X軸)と２軸(Y軸)
 
@@ -1456,12 +1456,12 @@ namespace SampleF
 			// フォアグランド補間	
 			//--------------------------------------------------
 			if (BG_Flg == false)	
-				Status = MC8000P.Nmc_2CIPExec(gBoardNo, gIcNo, Data, ItemCnt, IpAxis, PosDirFlg, RetractFlg);
+				Status = MC8000P.Nmc_2CIPExec(gBoardNo, gIcNo, Data, ItemCnt, IpAxis, SpdChgFlg, RetractFlg);
 			//--------------------------------------------------
 			// バックグランド補間	
 			//--------------------------------------------------
 			else
-				Status = MC8000P.Nmc_2CIPExec_BG(Handle, gBoardNo, gIcNo, Data, ItemCnt, IpAxis, PosDirFlg, RetractFlg);
+				Status = MC8000P.Nmc_2CIPExec_BG(Handle, gBoardNo, gIcNo, Data, ItemCnt, IpAxis, SpdChgFlg, RetractFlg);
 
 			CheckStatus_CIP(Status);
 		}
@@ -1472,7 +1472,7 @@ namespace SampleF
 		private void CIP2Exec_2()
 		{
 			Nmc_Status Status;
-			bool PosDirFlg = false;				// true:+方向, false:-方向
+			bool SpdChgFlg = false;				// true: each segment runs at its own speed, false: at the set speed
 			bool RetractFlg = false;			// true:リトラクトあり, false:リトラクトなし
 			int IpAxis = MakeIpAxis(0, 1);		// 補間対象軸：１軸(X軸)と２軸(Y軸)
 			// This count must match the number of entries in the initializer below, which is 8.
@@ -1521,12 +1521,12 @@ namespace SampleF
 			// フォアグランド補間	
 			//--------------------------------------------------
 			if (BG_Flg == false)	
-				Status = MC8000P.Nmc_2CIPExec(gBoardNo, gIcNo, Data, ItemCnt, IpAxis, PosDirFlg, RetractFlg);
+				Status = MC8000P.Nmc_2CIPExec(gBoardNo, gIcNo, Data, ItemCnt, IpAxis, SpdChgFlg, RetractFlg);
 			//--------------------------------------------------
 			// バックグランド補間	
 			//--------------------------------------------------
 			else
-				Status = MC8000P.Nmc_2CIPExec_BG(Handle, gBoardNo, gIcNo, Data, ItemCnt, IpAxis, PosDirFlg, RetractFlg);
+				Status = MC8000P.Nmc_2CIPExec_BG(Handle, gBoardNo, gIcNo, Data, ItemCnt, IpAxis, SpdChgFlg, RetractFlg);
 
 			CheckStatus_CIP(Status);
 		}
@@ -1537,7 +1537,7 @@ namespace SampleF
 		private void CIP3Exec()
 		{
 			Nmc_Status Status;
-			bool PosDirFlg = false;				// true:+方向, false:-方向
+			bool SpdChgFlg = false;				// true: each segment runs at its own speed, false: at the set speed
 			bool RetractFlg = false;			// true:リトラクトあり, false:リトラクトなし
 			int IpAxis = MakeIpAxis(0, 1, 2);	// 補間対象軸：１軸(X軸)と２軸(Y軸)と３軸(Z軸)
 			int ItemCnt = 4;					// 補間データ数
@@ -1558,12 +1558,12 @@ namespace SampleF
 			// フォアグランド補間	
 			//--------------------------------------------------
 			if (BG_Flg == false)
-				Status = MC8000P.Nmc_3CIPExec(gBoardNo, gIcNo, Data, ItemCnt, IpAxis, PosDirFlg, RetractFlg);
+				Status = MC8000P.Nmc_3CIPExec(gBoardNo, gIcNo, Data, ItemCnt, IpAxis, SpdChgFlg, RetractFlg);
 			//--------------------------------------------------
 			// バックグランド補間	
 			//--------------------------------------------------
 			else
-				Status = MC8000P.Nmc_3CIPExec_BG(Handle, gBoardNo, gIcNo, Data, ItemCnt, IpAxis, PosDirFlg, RetractFlg);
+				Status = MC8000P.Nmc_3CIPExec_BG(Handle, gBoardNo, gIcNo, Data, ItemCnt, IpAxis, SpdChgFlg, RetractFlg);
 
 			CheckStatus_CIP(Status);
 		}

@@ -111,9 +111,9 @@ namespace SampleG
 		/// </summary>
 		const ushort SUPPORT_BD_CNT = 3;
 		private _BD_INFO[] gBdInfo = 
-			{new _BD_INFO(41122, "MC8043P", 1, 1), 
-			 new _BD_INFO(41085, "MC8080P", 0, 2), 
-			 new _BD_INFO(41168, "MC8082P", 0, 2)};
+			{new _BD_INFO(41122, "MC8043P", (int)eIC_NAME.MC8100LA, 1), 
+			 new _BD_INFO(41085, "MC8080P", (int)eIC_NAME.MC8100, 2), 
+			 new _BD_INFO(41168, "MC8082P", (int)eIC_NAME.MC8100, 2)};
 		private System.Windows.Forms.GroupBox IDC_STATIC_MODE1;
 		private System.Windows.Forms.GroupBox IDC_STATIC_MODE2;
 		private System.Windows.Forms.Label IDC_STC_SPD_X;
@@ -1111,7 +1111,7 @@ namespace SampleG
 		private static void RunHomeSearchOfMode1(AXIS Axis){
 			// Only IcName 1 and 0 are handled. Any other value, including the unset 0xffff, starts
 			// no drive.
-			if(gIcName == 1){			//MCX314As
+			if(gIcName == (int)eIC_NAME.MC8100LA){			//MCX314As
 				MC8000P.Nmc_WriteReg1(gBoardNo, gIcNo, Axis, 0x10);		//原点近傍入力論理を設定
 				// On this IC the extended mode call carries the home-search mode word, where the
 				// other IC uses HomeMode. The second argument equals the one passed to HomeMode
@@ -1128,7 +1128,7 @@ namespace SampleG
 				// The drive starts last, after every parameter for the axis has been written.
 				MC8000P.Nmc_Command(gBoardNo, gIcNo, Axis, CMD.D_START);		//ドライブスタート
 
-			}else if(gIcName == 0){					//MCX304
+			}else if(gIcName == (int)eIC_NAME.MC8100){					//MCX304
 				MC8000P.Nmc_WriteReg1(gBoardNo, gIcNo, Axis, 0x10);			//原点近傍入力論理を設定
 				MC8000P.Nmc_WriteReg3(gBoardNo, gIcNo, Axis,  0x4D00);		//レジスタ機能初期設定
 				MC8000P.Nmc_HomeMode(gBoardNo, gIcNo, Axis, 0x495F);		//原点出しモード設定
