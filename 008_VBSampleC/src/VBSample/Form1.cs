@@ -973,7 +973,7 @@ namespace VBSample
 				if (CheckPulse(Pulse))
 				{
 					MC8043P_DLL.Nmc_Pulse_VB(Board, 15, Pulse);
-					MC8043P_DLL.Nmc_Command(Board, Convert.ToByte(1), Convert.ToByte(32));
+					MC8043P_DLL.Nmc_Command(Board, 1, 32);
 				}
 			}
 		}
@@ -989,7 +989,7 @@ namespace VBSample
 				if (CheckPulse(Pulse))
 				{
 					MC8043P_DLL.Nmc_Pulse_VB(Board, 15, Pulse);
-					MC8043P_DLL.Nmc_Command(Board, Convert.ToByte(1), Convert.ToByte(33));
+					MC8043P_DLL.Nmc_Command(Board, 1, 33);
 				}
 			}
 		}
@@ -1005,7 +1005,7 @@ namespace VBSample
 				if (CheckPulse(Pulse))
 				{
 					MC8043P_DLL.Nmc_Pulse_VB(Board, 15, Pulse);
-					MC8043P_DLL.Nmc_Command(Board, Convert.ToByte(1), Convert.ToByte(32));
+					MC8043P_DLL.Nmc_Command(Board, 1, 32);
 				}
 			}
 		}
@@ -1021,7 +1021,7 @@ namespace VBSample
 				if (CheckPulse(Pulse))
 				{
 					MC8043P_DLL.Nmc_Pulse_VB(Board, 15, Pulse);
-					MC8043P_DLL.Nmc_Command(Board, Convert.ToByte(1), Convert.ToByte(33));
+					MC8043P_DLL.Nmc_Command(Board, 1, 33);
 				}
 			}
 		}
@@ -1037,7 +1037,7 @@ namespace VBSample
 				if (CheckPulse(Pulse))
 				{
 					MC8043P_DLL.Nmc_Pulse_VB(Board, 15, Pulse);
-					MC8043P_DLL.Nmc_Command(Board, Convert.ToByte(1), Convert.ToByte(32));
+					MC8043P_DLL.Nmc_Command(Board, 1, 32);
 				}
 			}
 		}
@@ -1053,7 +1053,7 @@ namespace VBSample
 				if (CheckPulse(Pulse))
 				{
 					MC8043P_DLL.Nmc_Pulse_VB(Board, 15, Pulse);
-					MC8043P_DLL.Nmc_Command(Board, Convert.ToByte(1), Convert.ToByte(33));
+					MC8043P_DLL.Nmc_Command(Board, 1, 33);
 				}
 			}
 		}
@@ -1069,7 +1069,7 @@ namespace VBSample
 				if (CheckPulse(Pulse))
 				{
 					MC8043P_DLL.Nmc_Pulse_VB(Board, 15, Pulse);
-					MC8043P_DLL.Nmc_Command(Board, Convert.ToByte(1), Convert.ToByte(32));
+					MC8043P_DLL.Nmc_Command(Board, 1, 32);
 				}
 			}
 		}
@@ -1085,7 +1085,7 @@ namespace VBSample
 				if (CheckPulse(Pulse))
 				{
 					MC8043P_DLL.Nmc_Pulse_VB(Board, 15, Pulse);
-					MC8043P_DLL.Nmc_Command(Board, Convert.ToByte(1), Convert.ToByte(33));
+					MC8043P_DLL.Nmc_Command(Board, 1, 33);
 				}
 			}
 		}
@@ -1109,7 +1109,6 @@ namespace VBSample
 		{
 			int i;
 			int Ret;
-			string Disp;
 
 			for (i = 0; i <= 3; i++)
 			{
@@ -1117,41 +1116,40 @@ namespace VBSample
 				Ret = MC8043P_DLL.OpenMC8043P(i);
 				if (Ret == 0)
 				{
-					Disp = "ボード番号 " + i.ToString() + " のボードがありません";
-					Interaction.MsgBox(Disp);
+					Interaction.MsgBox("ボード番号 " + i.ToString() + " のボードがありません");
 					BoardOk[i] = 0;
 				}
 				else
 				{
 					BoardOk[i] = 1;
 					//初期化
-					MC8043P_DLL.Nmc_Reset((short)i);
+					MC8043P_DLL.Nmc_Reset(i);
 					//Reg1のセット
-					MC8043P_DLL.Nmc_WriteReg1((short)i, 15, 0);
+					MC8043P_DLL.Nmc_WriteReg1(i, 15, 0);
 					//Reg2のセット
-					MC8043P_DLL.Nmc_WriteReg2((short)i, 15, 0);
+					MC8043P_DLL.Nmc_WriteReg2(i, 15, 0);
 					//Reg3のセット
-					MC8043P_DLL.Nmc_WriteReg3((short)i, 15, 0);
+					MC8043P_DLL.Nmc_WriteReg3(i, 15, 0);
 					//加速オフセットのセット
-					MC8043P_DLL.Nmc_AccOfst((short)i, 15, 0);
+					MC8043P_DLL.Nmc_AccOfst(i, 15, 0);
 					//レンジのセット
-					MC8043P_DLL.Nmc_Range((short)i, 15, 800000);
+					MC8043P_DLL.Nmc_Range(i, 15, 800000);
 					//ジャークのセット
-					MC8043P_DLL.Nmc_Jerk((short)i, 15, 1010);
+					MC8043P_DLL.Nmc_Jerk(i, 15, 1010);
 					//加速度のセット
-					MC8043P_DLL.Nmc_Acc((short)i, 15, 100);
+					MC8043P_DLL.Nmc_Acc(i, 15, 100);
 					//減速度のセット
-					MC8043P_DLL.Nmc_Dec((short)i, 15, 100);
+					MC8043P_DLL.Nmc_Dec(i, 15, 100);
 					//始速度のセット
-					MC8043P_DLL.Nmc_StartSpd((short)i, 15, 100);
+					MC8043P_DLL.Nmc_StartSpd(i, 15, 100);
 					//運転速度のセット
-					MC8043P_DLL.Nmc_Speed((short)i, 15, 1000);
+					MC8043P_DLL.Nmc_Speed(i, 15, 1000);
 					//出力パルスのセット
-					MC8043P_DLL.Nmc_Pulse_VB((short)i, 15, 10000);
+					MC8043P_DLL.Nmc_Pulse_VB(i, 15, 10000);
 					//論理カウンタのセット
-					MC8043P_DLL.Nmc_Lp((short)i, 15, 0);
+					MC8043P_DLL.Nmc_Lp(i, 15, 0);
 					//実カウンタのセット
-					MC8043P_DLL.Nmc_Ep((short)i, 15, 0);
+					MC8043P_DLL.Nmc_Ep(i, 15, 0);
 
 				}
 			}
@@ -1174,11 +1172,10 @@ namespace VBSample
 		private void Timer1_Tick(object eventSender, System.EventArgs eventArgs)
 		{
 			int Data;
-			int temp_value;
 			if (BoardOk[0] == 1)
 			{
 				// Reg2の読み出し
-				Data = MC8043P_DLL.Nmc_ReadReg2((short)(0), 1);
+				Data = MC8043P_DLL.Nmc_ReadReg2(0, 1);
 				if ((Data & 0x4) != 0)
 				{
 					lblXLMTP1.Text = "ON ";
@@ -1196,14 +1193,13 @@ namespace VBSample
 					lblXLMTM1.Text = "OFF";
 				}
 				// 現在位置の読み出し
-				temp_value = MC8043P_DLL.Nmc_ReadLp((short)(0), 1);
-				Text1.Text = temp_value.ToString();
+				Text1.Text = MC8043P_DLL.Nmc_ReadLp(0, 1).ToString();
 			}
 
 			if (BoardOk[1] == 1)
 			{
 				// Reg2の読み出し
-				Data = MC8043P_DLL.Nmc_ReadReg2((short)(1), 1);
+				Data = MC8043P_DLL.Nmc_ReadReg2(1, 1);
 				if ((Data & 0x4) != 0)
 				{
 					lblXLMTP2.Text = "ON ";
@@ -1221,14 +1217,13 @@ namespace VBSample
 					lblXLMTM2.Text = "OFF";
 				}
 				// 現在位置の読み出し
-				temp_value = MC8043P_DLL.Nmc_ReadLp((short)(1), 1);
-				Text4.Text = temp_value.ToString();
+				Text4.Text = MC8043P_DLL.Nmc_ReadLp(1, 1).ToString();
 			}
 
 			if (BoardOk[2] == 1)
 			{
 				// Reg2の読み出し
-				Data = MC8043P_DLL.Nmc_ReadReg2((short)(2), 1);
+				Data = MC8043P_DLL.Nmc_ReadReg2(2, 1);
 				if ((Data & 0x4) != 0)
 				{
 					lblXLMTP3.Text = "ON ";
@@ -1246,14 +1241,13 @@ namespace VBSample
 					lblXLMTM3.Text = "OFF";
 				}
 				// 現在位置の読み出し
-				temp_value = MC8043P_DLL.Nmc_ReadLp((short)(2), 1);
-				Text6.Text = temp_value.ToString();
+				Text6.Text = MC8043P_DLL.Nmc_ReadLp(2, 1).ToString();
 			}
 
 			if (BoardOk[3] == 1)
 			{
 				// Reg2の読み出し
-				Data = MC8043P_DLL.Nmc_ReadReg2((short)(3), 1);
+				Data = MC8043P_DLL.Nmc_ReadReg2(3, 1);
 				if ((Data & 0x4) != 0)
 				{
 					lblXLMTP4.Text = "ON ";
@@ -1271,8 +1265,7 @@ namespace VBSample
 					lblXLMTM4.Text = "OFF";
 				}
 				// 現在位置の読み出し
-				temp_value = MC8043P_DLL.Nmc_ReadLp((short)(3), 1);
-				Text8.Text = temp_value.ToString();
+				Text8.Text = MC8043P_DLL.Nmc_ReadLp(3, 1).ToString();
 			}
 		}
 
