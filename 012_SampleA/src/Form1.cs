@@ -116,8 +116,7 @@ namespace SampleA
 				timer1.Start();
 
 				// タイトルにボード番号表示
-				string s = this.Text + "　　[ ボード " + gBoardNo.ToString() + " ]";
-				this.Text = s;
+				this.Text += "　　[ ボード " + gBoardNo.ToString() + " ]";
 
 				// ボードがIC1個仕様ならIC-B入力を無効にする
 				if (gIcCnt <= 1)

@@ -102,8 +102,7 @@ namespace SampleB
 				timer1.Start();
 
 				// タイトルバーにボード番号を表示
-				string s = this.Text + "　　[ ボード " + gBoardNo.ToString() + " ]";
-				this.Text = s;
+				this.Text += "　　[ ボード " + gBoardNo.ToString() + " ]";
 
 				if(gIcCnt <= 1)
 					GRP_IC_B.Enabled = false;
@@ -454,7 +453,6 @@ namespace SampleB
 			int [] arrayRr3Z1 = new int[2];
 			int [] arrayRr3Z2 = new int[2];
 			int pX, pY, pZ1, pZ2;
-			MessageDelegate md;
 
 			// Only controllers present on the board are read; entries past gIcCnt stay 0.
 			for(int IcNo = (int)IC_NO.IC1; IcNo<gIcCnt; IcNo++)
@@ -465,11 +463,10 @@ namespace SampleB
 				arrayRr3Z1[IcNo] = pZ1;
 				arrayRr3Z2[IcNo] = pZ2;
 			}
-			md = new MessageDelegate(message);
 			// isr runs on the driver's callback thread, so the message box must be marshalled to
 			// the UI thread with Invoke; Invoke blocks until the user closes the box, so the next
 			// event waits behind it.
-			this.Invoke(md, new object[] {arrayRr3X});
+			this.Invoke(new MessageDelegate(message), new object[] {arrayRr3X});
 		}
 
 		// ***** メッセージを表示する *****

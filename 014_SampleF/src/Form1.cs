@@ -183,9 +183,7 @@ namespace SampleF
 				//--------------------------------------------------
 				// ボード名称を表示
 				//--------------------------------------------------
-				string Message = this.Text;
-				Message += "　　[ ボード " + gBoardNo.ToString() + " ] " + gBoardName.ToString();
-				Text = Message;
+				Text += "　　[ ボード " + gBoardNo.ToString() + " ] " + gBoardName;
 			}
 			else
 			{
@@ -1575,12 +1573,10 @@ namespace SampleF
 
 		void CheckStatus_BP(Nmc_Status Status)
 		{
-			MessageDelegateBP1 Delegate = new MessageDelegateBP1(messageBP1);
-
 			// Invoke marshals the result onto the UI thread and blocks the caller until the
 			// message box is closed. In a worker-thread run the worker waits here. In a background
 			// run the caller is already the UI thread, so Invoke runs the handler directly.
-			Invoke(Delegate, new object[]{Status});
+			Invoke(new MessageDelegateBP1(messageBP1), new object[]{Status});
 		}
 
 		void messageBP1(Nmc_Status Status)
@@ -1645,9 +1641,7 @@ namespace SampleF
 
 		void CheckStatus_BP(int WParam, Nmc_Status Status)
 		{
-			MessageDelegateBP2 Delegate = new MessageDelegateBP2(messageBP2);
-
-			Invoke(Delegate, new object[]{WParam, Status});
+			Invoke(new MessageDelegateBP2(messageBP2), new object[]{WParam, Status});
 		}
 
 		void messageBP2(int WParam, Nmc_Status Status)
@@ -1727,8 +1721,7 @@ namespace SampleF
 
 		void CheckStatus_CIP(Nmc_Status Status)
 		{
-			MessageDelegateCIP1 Delegate = new MessageDelegateCIP1(messageCIP1);
-			Invoke(Delegate, new object[]{Status});
+			Invoke(new MessageDelegateCIP1(messageCIP1), new object[]{Status});
 		}
 
 		void messageCIP1(Nmc_Status Status)
@@ -1793,8 +1786,7 @@ namespace SampleF
 
 		void CheckStatus_CIP(int WParam, Nmc_Status Status)
 		{
-			MessageDelegateCIP2 Delegate = new MessageDelegateCIP2(messageCIP2);
-			Invoke(Delegate, new object[]{WParam, Status});
+			Invoke(new MessageDelegateCIP2(messageCIP2), new object[]{WParam, Status});
 		}
 
 		void messageCIP2(int WParam, Nmc_Status Status)

@@ -161,7 +161,7 @@ namespace SampleG
 				string msg = "";
 				this.Text = this.Text + "　　[ ボード " + 
 							gBoardNo.ToString() + " ] " +
-						    gBoardName.ToString();
+						    gBoardName;
 				// The IC label is shown only on boards with two ICs. gIcNo indexes IcNm, so it
 				// must stay 0 or 1.
 				if(gIcCnt >= 2){
