@@ -43,7 +43,7 @@ Friend Class FormF
 #End Region
 	
 	Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        Dim MsgStr(2) As String
+        Dim IcNames(2) As String
 
 		InitBdInfo()
 
@@ -54,15 +54,15 @@ Friend Class FormF
 
             ' A board without interpolation still opens and shows its registers. The user is only
             ' warned.
-            If gIcName <> 1 Then
+            If gIcName <> IC_MCX314AS Then
                 MsgBox("このボードは " & gBoardName & " です。補間機能がありません。" & vbCr & "サンプルプログラムを終了して下さい。", MsgBoxStyle.Exclamation)
             End If
 
-            MsgStr(0) = "IC-A"
-            MsgStr(1) = "IC-B"
+            IcNames(0) = "IC-A"
+            IcNames(1) = "IC-B"
             ' The IC name is added to the title only when the board has two or more ICs.
             If gIcCnt >= 2 Then
-                DefInstance.Text = DefInstance.Text & "　　[ ボード " & 0 & " ]  " & gBoardName & " ( " & MsgStr(0) & " )"
+                DefInstance.Text = DefInstance.Text & "　　[ ボード " & 0 & " ]  " & gBoardName & " ( " & IcNames(0) & " )"
             Else
                 DefInstance.Text = DefInstance.Text & "　　[ ボード " & 0 & " ]  " & gBoardName
             End If

@@ -352,8 +352,8 @@ Partial Friend Class FormF
 
         Select Case m.Msg
 
-            ' 1025 and 1026 are WM_USER (1024) + 1 and + 2.
-            Case 1025 ' WM_BP_END
+            ' WM_BP_END and WM_CIP_END are WM_USER (1024) + 1 and + 2.
+            Case WM_BP_END
 
                 If DefInstance.ChkBdDisp.CheckState = System.Windows.Forms.CheckState.Checked Then
                     ' WParam is passed to Nmc_IPGetMsgNo to get the board and IC numbers. It is
@@ -366,7 +366,7 @@ Partial Friend Class FormF
                 Ret = m.LParam.ToInt32()
                 CheckStatus_BP(Ret)
 
-            Case 1026 ' WM_CIP_END
+            Case WM_CIP_END
 
                 If DefInstance.ChkBdDisp.CheckState = System.Windows.Forms.CheckState.Checked Then
                     Nmc_IPGetMsgNo(m.WParam.ToInt32, boardno, icno)

@@ -29,8 +29,8 @@ Module Module1
 	Public Const IP_U As Short = 3			    ' IP軸 U軸
 
 	'IC数定義
-	Public Const gBoardNo As Integer = IP_X	            ' オープン済みのボードＮｏ設定
-	Public Const gIcNo As Integer = IP_X			    ' 軸を設定（IP軸）
+	Public Const gBoardNo As Integer = 0	            ' オープン済みのボードＮｏ設定
+	Public Const gIcNo As Integer = 0			    ' 軸を設定（IP軸）
 	Public gDeviceID As Short                      ' デバイスＩＤを格納
 	Public gBoardName As String                    ' ボード名 を格納
 	Public gIcName As Short					            ' IcName
@@ -47,23 +47,23 @@ Module Module1
 	''' </summary>
 	Sub InitBdInfo()
 		'MC8043P
-		gBdInfo(0).DeviceID = -24414
+		gBdInfo(0).DeviceID = MC8000P_DLL.ID_MC8043P
 		gBdInfo(0).BoardName = "MC8043P"            ' ボード名
 		' IcName holds IC_MCX304 or IC_MCX314AS. IcCnt is how many chips MC_Open resets and
 		' configures.
-		gBdInfo(0).IcName = 1
+		gBdInfo(0).IcName = IC_MCX314AS
 		gBdInfo(0).IcCnt = 1
 
 		'MC8080P
-		gBdInfo(1).DeviceID = -24451
+		gBdInfo(1).DeviceID = MC8000P_DLL.ID_MC8080P
 		gBdInfo(1).BoardName = "MC8080P"
-		gBdInfo(1).IcName = 0
+		gBdInfo(1).IcName = IC_MCX304
 		gBdInfo(1).IcCnt = 2
 
 		'MC8082P
-		gBdInfo(2).DeviceID = -24368
+		gBdInfo(2).DeviceID = MC8000P_DLL.ID_MC8082P
 		gBdInfo(2).BoardName = "MC8082P"
-		gBdInfo(2).IcName = 0
+		gBdInfo(2).IcName = IC_MCX304
 		gBdInfo(2).IcCnt = 2
 	End Sub
 
@@ -104,7 +104,7 @@ Module Module1
 		End If
 
 		' 初期化
-		For i = IP_X To gIcCnt - 1
+		For i = 0 To gIcCnt - 1
 			MC8000P_DLL.Nmc_Reset(No, i)
 
 			' インポートプロファイル ------
@@ -113,7 +113,7 @@ Module Module1
 			' モードレジスタ2: 
 			MC8000P_DLL.Nmc_WriteReg2(No, i, &HF, &H2000S)
 			' モードレジスタ3:   
-			If (gDeviceID = -24451 Or gDeviceID = -24368) Then
+			If (gDeviceID = MC8000P_DLL.ID_MC8080P Or gDeviceID = MC8000P_DLL.ID_MC8082P) Then
 				' These two IDs are the MC8080P and MC8082P entries in gBdInfo; any other board
 				' gets register 3 cleared.
 				MC8000P_DLL.Nmc_WriteReg3(No, i, &HF, &H4F00S)	' '-OT-LMT,+OT+LMT,-OTLMT有効
@@ -182,50 +182,50 @@ Module Module1
 	Function MakeIp2Axis(ByRef Axis1 As Integer, ByRef Axis2 As Integer) As Integer
 		' Each axis takes 2 bits, so this only works for IP_X to IP_U (0 to 3). Example: X=0, Y=1
 		' gives 0 Or 4 = 4.
-		MakeIp2Axis = CInt(Axis1 Or (Axis2 * 4))
+		MakeIp2Axis = Axis1 Or (Axis2 * 4)
 	End Function
 
 	' 3軸指定をIpAxis変数に変換する
 	Function MakeIp3Axis(ByRef Axis1 As Integer, ByRef Axis2 As Integer, ByRef Axis3 As Integer) As Integer
 		' Axis3 sits in bits 4 and 5. Example: X=0, Y=1, Z=2 gives 0 Or 4 Or 32 = 36.
-		MakeIp3Axis = CInt(Axis1 Or (Axis2 * 4) Or (Axis3 * 16))
+		MakeIp3Axis = Axis1 Or (Axis2 * 4) Or (Axis3 * 16)
 	End Function
 
 	' ＢＰ補間関数のMCXStatusの値からエラーの場合メッセージを表示する
 	Sub CheckStatus_BP(ByRef Status As Integer)
 		' The high byte &H1 marks BP interpolation. Codes not listed here show no message.
 		Select Case Status
-			Case &H102
+			Case MC8000P_DLL.BP_END
 				' 正常終了
 				MsgBox("正常終了", MsgBoxStyle.Information, "ＢＰ補間")
-			Case &H111
+			Case MC8000P_DLL.BP_CNT_ERR
 				' 指定した補間データ数が範囲外です。
 				MsgBox("指定した補間データ数が範囲外です", MsgBoxStyle.Critical, "ＢＰ補間")
-			Case &H112
+			Case MC8000P_DLL.BP_ALREADY_EXEC
 				' 既に補間実行中です
 				MsgBox("既に補間実行中です", MsgBoxStyle.Critical, "ＢＰ補間")
-			Case &H113
+			Case MC8000P_DLL.BP_THREAD_ERR
 				' スレッドを起動できませんでした
 				MsgBox("スレッドを起動できませんでした", MsgBoxStyle.Critical, "ＢＰ補間")
-			Case &H114
+			Case MC8000P_DLL.BP_MALLOC_ERR
 				' メモリを確保できませんでした
 				MsgBox("メモリを確保できませんでした", MsgBoxStyle.Critical, "ＢＰ補間")
-			Case &H116
+			Case MC8000P_DLL.BP_PARAM_ERR
 				' 引数の値が正しくない
 				MsgBox("引数の値が正しくない", MsgBoxStyle.Critical, "ＢＰ補間")
-			Case &H117
+			Case MC8000P_DLL.BP_NOT_OPEN_ERR
 				' 指定したボードがオープンされていません
 				MsgBox("指定したボードがオープンされていません", MsgBoxStyle.Critical, "ＢＰ補間")
-			Case &H118
+			Case MC8000P_DLL.BP_OTHER_ERR
 				' その他のエラーです
 				MsgBox("その他のエラーです", MsgBoxStyle.Critical, "ＢＰ補間")
-			Case &H121
+			Case MC8000P_DLL.BP_STOP
 				' 補間が途中で停止しました
 				MsgBox("補間が途中で停止しました", MsgBoxStyle.Critical, "ＢＰ補間")
-			Case &H122
+			Case MC8000P_DLL.BP_USER_STOP
 				' ユーザーが中断しました
 				MsgBox("ユーザーが中断しました", MsgBoxStyle.Critical, "ＢＰ補間")
-			Case &H123
+			Case MC8000P_DLL.BP_DRIVE_ERR
 				' ボードでエラー発生
 				MsgBox("ボードでエラー発生", MsgBoxStyle.Critical, "ＢＰ補間")
 		End Select
@@ -236,40 +236,40 @@ Module Module1
 		' The high byte &H2 marks continuous interpolation; the low byte has the same meaning as
 		' in CheckStatus_BP, plus &H215. Unlisted codes show nothing.
 		Select Case Status
-			Case &H202
+			Case MC8000P_DLL.CIP_END
 				' 正常終了
 				MsgBox("正常終了", MsgBoxStyle.Information, "連続補間")
-			Case &H211
+			Case MC8000P_DLL.CIP_CNT_ERR
 				' 指定した補間データ数が範囲外です。
 				MsgBox("指定した補間データ数が範囲外です", MsgBoxStyle.Critical, "連続補間")
-			Case &H212
+			Case MC8000P_DLL.CIP_ALREADY_EXEC
 				' 既に補間実行中です
 				MsgBox("既に補間実行中です", MsgBoxStyle.Critical, "連続補間")
-			Case &H213
+			Case MC8000P_DLL.CIP_THREAD_ERR
 				' スレッドを起動できませんでした
 				MsgBox("スレッドを起動できませんでした", MsgBoxStyle.Critical, "連続補間")
-			Case &H214
+			Case MC8000P_DLL.CIP_MALLOC_ERR
 				' メモリを確保できませんでした
 				MsgBox("メモリを確保できませんでした", MsgBoxStyle.Critical, "連続補間")
-			Case &H215
+			Case MC8000P_DLL.CIP_CMD_ERR
 				' 指定したコマンドが間違っています
 				MsgBox("指定したコマンドが間違っています", MsgBoxStyle.Critical, "連続補間")
-			Case &H216
+			Case MC8000P_DLL.CIP_PARAM_ERR
 				' 引数の値が正しくない
 				MsgBox("引数の値が正しくない", MsgBoxStyle.Critical, "連続補間")
-			Case &H217
+			Case MC8000P_DLL.CIP_NOT_OPEN_ERR
 				' 指定したボードがオープンされていません
 				MsgBox("指定したボードがオープンされていません", MsgBoxStyle.Critical, "連続補間")
-			Case &H218
+			Case MC8000P_DLL.CIP_OTHER_ERR
 				' その他のエラーです
 				MsgBox("その他のエラーです", MsgBoxStyle.Critical, "連続補間")
-			Case &H221
+			Case MC8000P_DLL.CIP_STOP
 				' 補間が途中で停止しました
 				MsgBox("補間が途中で停止しました", MsgBoxStyle.Critical, "連続補間")
-			Case &H222
+			Case MC8000P_DLL.CIP_USER_STOP
 				' ユーザーが中断しました
 				MsgBox("ユーザーが中断しました", MsgBoxStyle.Critical, "連続補間")
-			Case &H223
+			Case MC8000P_DLL.CIP_DRIVE_ERR
 				' ボードでエラー発生
 				MsgBox("ボードでエラー発生", MsgBoxStyle.Critical, "連続補間")
 		End Select
