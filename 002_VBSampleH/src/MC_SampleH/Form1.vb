@@ -92,7 +92,7 @@ Friend Class Form1
         Call MC8043P_DLL.Nmc_Pulse_VB(0, Axis, 3500)
 
         '駆動指令(スタート)を記憶する。
-        Call MC8043P_DLL.Nmc_Command(0, Axis, &H62)
+        Call MC8043P_DLL.Nmc_Command(0, Axis, MC8043P_DLL.CMD_HOME_EXEC)
 
     End Sub
 
@@ -103,7 +103,7 @@ Friend Class Form1
 	Private Sub COMMAND_BUTTON_CLEAR_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_CLEAR.Click
 
 		'論理位置カウンタをCL=0にする
-		Call MC8043P_DLL.Nmc_Lp(0, 15, 0)
+		Call MC8043P_DLL.Nmc_Lp(0, MC8043P_DLL.AXIS_ALL, 0)
 
 	End Sub
 
@@ -112,49 +112,49 @@ Friend Class Form1
 	''' handlers and in the timer reads.
 	''' </summary>
 	Private Sub COMMAND_BUTTON_X_RUN_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_X_RUN.Click
-		Call RunHomeSearch(1) 'X軸
+		Call RunHomeSearch(MC8043P_DLL.AXIS_X)
 
 	End Sub
 
 	Private Sub COMMAND_BUTTON_X_STOP_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_X_STOP.Click
 
 		'定速停止を行います。
-		Call MC8043P_DLL.Nmc_Command(0, 1, &H26)
+		Call MC8043P_DLL.Nmc_Command(0, MC8043P_DLL.AXIS_X, MC8043P_DLL.CMD_STOP_DEC)
 
 	End Sub
 
 	Private Sub COMMAND_BUTTON_Y_RUN_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_Y_RUN.Click
-		Call RunHomeSearch(2) 'Y軸
+		Call RunHomeSearch(MC8043P_DLL.AXIS_Y)
 
 	End Sub
 
 	Private Sub COMMAND_BUTTON_Y_STOP_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_Y_STOP.Click
 
 		'定速停止を行います。
-		Call MC8043P_DLL.Nmc_Command(0, 2, &H26)
+		Call MC8043P_DLL.Nmc_Command(0, MC8043P_DLL.AXIS_Y, MC8043P_DLL.CMD_STOP_DEC)
 
 	End Sub
 
 	Private Sub COMMAND_BUTTON_Z_RUN_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_Z_RUN.Click
-		Call RunHomeSearch(4)  'Z軸
+		Call RunHomeSearch(MC8043P_DLL.AXIS_Z)
 
 	End Sub
 
 	Private Sub COMMAND_BUTTON_Z_STOP_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_Z_STOP.Click
 
 		'定速停止を行います。
-		Call MC8043P_DLL.Nmc_Command(0, 4, &H26)
+		Call MC8043P_DLL.Nmc_Command(0, MC8043P_DLL.AXIS_Z, MC8043P_DLL.CMD_STOP_DEC)
 
 	End Sub
 
 	Private Sub COMMAND_BUTTON_U_RUN_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_U_RUN.Click
-		Call RunHomeSearch(8)  'U軸
+		Call RunHomeSearch(MC8043P_DLL.AXIS_U)
 	End Sub
 
 	Private Sub COMMAND_BUTTON_U_STOP_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_U_STOP.Click
 
 		'定速停止を行います。
-		Call MC8043P_DLL.Nmc_Command(0, 8, &H26)
+		Call MC8043P_DLL.Nmc_Command(0, MC8043P_DLL.AXIS_U, MC8043P_DLL.CMD_STOP_DEC)
 
 	End Sub
 
@@ -342,26 +342,26 @@ Friend Class Form1
 		' Ａ群レジスタの状態をモニタ表示
 		'  Ａ群レジスタのbit15からbit0に対して，●(1)／○(0)の文字列を作成します。
 		'
-		Dim Q As String
-		Dim p As Short
-		Dim r As Integer
-		Q = ""
+		Dim RegStr As String
+		Dim Bit As Short
+		Dim BitMask As Integer
+		RegStr = ""
 
-		For p = 15 To 0 Step -1
-			' 2 ^ p is a Double. Option Strict Off converts it to an Integer, so r is an exact
+		For Bit = 15 To 0 Step -1
+			' 2 ^ Bit is a Double. Option Strict Off converts it to an Integer, so BitMask is an exact
 			' power of two from 1 to 32768.
-			r = 2 ^ p
-			If (IntData And r) Then
-				Q = Q & "●"
+			BitMask = 2 ^ Bit
+			If (IntData And BitMask) Then
+				RegStr = RegStr & "●"
 			Else
-				Q = Q & "○"
+				RegStr = RegStr & "○"
 			End If
-			If p = 8 Then
-				Q = Q & "　"
+			If Bit = 8 Then
+				RegStr = RegStr & "　"
 			End If
-		Next p
+		Next Bit
 
-		ChgStrFromInt = Q
+		ChgStrFromInt = RegStr
 	End Function
 End Class
 End Namespace

@@ -69,7 +69,7 @@ Friend Class FormH
 	Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		
         ' The array has indices 0 to 2; only index 0 appears in the title.
-        Dim BOARDNAME(2) As String
+        Dim IcNames(2) As String
 		
 		'他の同一プログラムの実行をキャンセルする
         If UBound(Process.GetProcessesByName(Process.GetCurrentProcess.ProcessName)) > 0 Then
@@ -81,17 +81,17 @@ Friend Class FormH
 		If MC_Open(0, 0) = True Then
 			gBdOpenFlg = True
 			' This only warns; the program keeps running on a board without sync functions.
-			If gIcName <> 1 Then
+			If gIcName <> IC_MCX314AS Then
                 MsgBox("このボードは " & gBoardName & " です。同期動作機能がありません。" & vbCr & "サンプルプログラムを終了して下さい。", MsgBoxStyle.Exclamation)
 			End If
 			'ボード名の設定（画面表示用）
-			BOARDNAME(0) = "IC-A"
-			BOARDNAME(1) = "IC-B"
+			IcNames(0) = "IC-A"
+			IcNames(1) = "IC-B"
 			'		ボード個数が2個以上であればボードICの表示を行う
 			If gIcCnt >= 2 Then
 				' Main is declared in FormH, so the constructor makes the first FormH the default
 				' instance, and this edits the running form's title.
-				DefInstance.Text = DefInstance.Text & "　　[ ボード " & gBdNo & " ]  " & gBoardName & " ( " & BOARDNAME(0) & " )"
+				DefInstance.Text = DefInstance.Text & "　　[ ボード " & gBdNo & " ]  " & gBoardName & " ( " & IcNames(0) & " )"
 			Else
 				DefInstance.Text = DefInstance.Text & "　　[ ボード " & gBdNo & " ]  " & gBoardName
 			End If
@@ -161,7 +161,7 @@ Friend Class FormH
 		Call Nmc_SyncMode(gBdNo, gStNo, AXS_Z, 0, 1)
 		
 		'Yのみ定量パルスドライブ（＋方向）の指令
-		Call Nmc_Command(gBdNo, gStNo, AXS_Y, &H20)
+		Call Nmc_Command(gBdNo, gStNo, AXS_Y, CMD_F_DRV_P)
 		
 	End Sub
 	
@@ -195,9 +195,9 @@ Friend Class FormH
 		Call Nmc_SyncMode(gBdNo, gStNo, AXS_Y Or AXS_Z, 0, &H10)
 		
 		'Y,Z軸を＋方向連続パルスドライブ
-		Call Nmc_Command(gBdNo, gStNo, AXS_Y Or AXS_Z, &H22)
+		Call Nmc_Command(gBdNo, gStNo, AXS_Y Or AXS_Z, CMD_C_DRV_P)
 		'X軸を－方向定量パルスドライブ
-		Call Nmc_Command(gBdNo, gStNo, AXS_X, &H21)
+		Call Nmc_Command(gBdNo, gStNo, AXS_X, CMD_F_DRV_M)
 	End Sub
 	
 	' サンプル３．
@@ -224,7 +224,7 @@ Friend Class FormH
 		Call Nmc_SyncMode(gBdNo, gStNo, AXS_Y Or AXS_Z, 0, &H40)
 		
 		'X,Y,Z軸を＋方向連続パルスドライブ
-		Call Nmc_Command(gBdNo, gStNo, AXS_X Or AXS_Y Or AXS_Z, &H22)
+		Call Nmc_Command(gBdNo, gStNo, AXS_X Or AXS_Y Or AXS_Z, CMD_C_DRV_P)
 		
 	End Sub
 	
@@ -257,7 +257,7 @@ Friend Class FormH
 		Call Nmc_WriteReg7(gBdNo, gStNo, 0)
 		
 		'Xのみ定量パルスドライブ（＋方向）の指令
-		Call Nmc_Command(gBdNo, gStNo, AXS_X, &H20)
+		Call Nmc_Command(gBdNo, gStNo, AXS_X, CMD_F_DRV_P)
 		
 	End Sub
 	
@@ -267,7 +267,7 @@ Friend Class FormH
 		Call Nmc_SyncMode(gBdNo, gStNo, AXS_X Or AXS_Y Or AXS_Z Or AXS_U, 0, 0)
 		Call Nmc_Command(gBdNo, gStNo, _
 				AXS_X Or AXS_Y Or AXS_Z Or AXS_U, _
-				&H26)
+				CMD_STOP_DEC)
 		' This is the only place the example buttons are enabled again; a run that finishes by
 		' itself leaves them disabled until Stop is pressed.
 		Call SetButtonStateForIdle()
