@@ -12,7 +12,7 @@ Public Class FormK
             '//------
             '// このサンプルが対応するボードのチェック
             '//------
-            If (gIcName <> 2) Then
+            If (gIcName <> IC_MCX514) Then
                 ' An unsupported board only produces this warning. The form still starts the timer
                 ' and runs.
                 Dim wMsg As String = "このボードは" + gBoardName + "です。このサンプルは使用できません。" + Environment.NewLine + "サンプルプログラムを終了して下さい。"
@@ -250,7 +250,7 @@ Public Class FormK
         Nmc_Pulse_VB(0, 0, 2, 19371)  '// 目標座標Y=19371µmに設定
 
         '// ヘリカル演算の実行
-        Nmc_Command_IP(0, 0, 108)
+        Nmc_Command_IP(0, 0, MC8500P_CMD_HLPCCW)
 
         Dim lRet As Long
 
@@ -281,7 +281,7 @@ Public Class FormK
         Nmc_Pulse_VB(0, 0, 4, 3000)              '// 目標座標Z=3000pls に設定
 
         '// ヘリカル補間の実行
-        Nmc_Command_IP(0, 0, 106)
+        Nmc_Command_IP(0, 0, MC8500P_CMD_HLCCW)
 
         ' RunFlg is set only after the drive command, so the next tick that finds X axis drive
         ' status 0 marks the end of this move and restores the buttons.
@@ -312,7 +312,7 @@ Public Class FormK
         Nmc_Pulse_VB(0, 0, 2, 0)      '// 目標座標Y=0µmに設定
 
         '// ヘリカル演算の実行
-        Nmc_Command_IP(0, 0, 107)
+        Nmc_Command_IP(0, 0, MC8500P_CMD_HLPCW)
 
         Dim lRet As Long
 
@@ -344,7 +344,7 @@ Public Class FormK
         Nmc_Pulse_VB(0, 0, 4, 3000)   '// 目標座標Z=3000plsに設定 
 
         '// ヘリカル補間の実行
-        Nmc_Command_IP(0, 0, 105)
+        Nmc_Command_IP(0, 0, MC8500P_CMD_HLCW)
 
 
         RunFlg = True
@@ -373,7 +373,7 @@ Public Class FormK
         Nmc_Pulse_VB(0, 0, 2, 0)             '// 目標座標Y=0µmに設定
 
         '// ヘリカル演算の実行
-        Nmc_Command_IP(0, 0, 108)
+        Nmc_Command_IP(0, 0, MC8500P_CMD_HLPCCW)
 
         Dim lRet As Long
 
@@ -406,7 +406,7 @@ Public Class FormK
         Nmc_Pulse_VB(0, 0, 8, 400)               '// 目標座標U=400plsに設定 
 
         '// ヘリカル補間の実行
-        Nmc_Command_IP(0, 0, 106)
+        Nmc_Command_IP(0, 0, MC8500P_CMD_HLCCW)
 
 
         RunFlg = True
@@ -427,7 +427,7 @@ Public Class FormK
     Private Sub CmdStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdStop.Click
         ' The stop goes to the X axis (value 1), the same axis whose drive status ends a run in
         ' Timer1_Tick.
-        Nmc_Command(0, 0, 1, 87)    '// 停止
+        Nmc_Command(0, 0, 1, MC8500P_CMD_DRVFBRK)    '// 停止
     End Sub
 
     ''' <summary>

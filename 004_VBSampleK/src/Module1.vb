@@ -47,12 +47,12 @@ Module Module1
     ''' holds an IC_MCX* type code and IcCnt holds 1 or 2.
     ''' </summary>
     Public gBdInfo() As BD_INFO = New BD_INFO(5) { _
-        New BD_INFO(&HA0A2S, "MC8043P", 1, 1), _
-        New BD_INFO(&HA07DS, "MC8080P", 0, 2), _
-        New BD_INFO(&HA0D0S, "MC8082P", 0, 2), _
-        New BD_INFO(&H200ES, "MC8041P", 1, 1), _
-        New BD_INFO(&HA808S, "MC8541P", 2, 1), _
-        New BD_INFO(&HA809S, "MC8581P", 2, 2)}
+        New BD_INFO(ID_MC8043P, "MC8043P", IC_MCX314AS, 1), _
+        New BD_INFO(ID_MC8080P, "MC8080P", IC_MCX304, 2), _
+        New BD_INFO(ID_MC8082P, "MC8082P", IC_MCX304, 2), _
+        New BD_INFO(ID_MC8041P, "MC8041P", IC_MCX314AS, 1), _
+        New BD_INFO(ID_MC8541P, "MC8541P", IC_MCX514, 1), _
+        New BD_INFO(ID_MC8581P, "MC8581P", IC_MCX514, 2)}
 
     '******** 操作するボード番号をここで設定します（0初期値) ******
     Public Const gBoardNo = 0 'ボード番号
@@ -138,7 +138,7 @@ Module Module1
             Nmc_WriteReg1(No, IcNo, 15, &H0)       'レジスタ1の設定 
             Nmc_WriteReg2(No, IcNo, 15, &H800)      'レジスタ2の設定 
             Nmc_WriteReg3(No, IcNo, 15, &H0)       'レジスタ3の設定
-            Nmc_AccOfst(No, IcNo, 15, 0&)           'ACCﾃﾞｰﾀｵﾌｾｯﾄ(ACCFｵﾌｾｯﾄ)の設定  
+            Nmc_AccOfst(No, IcNo, 15, 0)           'ACCﾃﾞｰﾀｵﾌｾｯﾄ(ACCFｵﾌｾｯﾄ)の設定  
             Nmc_Jerk(No, IcNo, 15, 619000)          'Jerkの設定 
             Nmc_Acc(No, IcNo, 15, 125000)           'Accの設定 
             Nmc_Dec(No, IcNo, 15, 125000)           'Decの設定 
@@ -147,8 +147,8 @@ Module Module1
             Nmc_Pulse_VB(No, IcNo, 15, 10000)      'パルス数を設定 
             Nmc_CompP(No, IcNo, 15, 0)             '＋方向ソフトリミットの設定 
             Nmc_CompM(No, IcNo, 15, 0)             '−方向ソフトリミットの設定
-            Nmc_Lp(No, IcNo, 15, 0&)                ' LPデータの設定 
-            Nmc_Ep(No, IcNo, 15, 0&)                ' EPデータの設定 
+            Nmc_Lp(No, IcNo, 15, 0)                ' LPデータの設定 
+            Nmc_Ep(No, IcNo, 15, 0)                ' EPデータの設定 
             '-----  ---------------------------------------------------------------------------------------------------
         Next
         Return True

@@ -70,7 +70,7 @@ Friend Class Form1
 		Dim Index As Short = CmdDrvStop.GetIndex(eventSender)
 		
 		'駆動の停止
-		MC8000P_DLL.Nmc_Command(gBoardNo, Index, 1, 39) 'DSTP([ch], 1, control)
+		MC8000P_DLL.Nmc_Command(gBoardNo, Index, 1, MC8000P_DLL.CMD_STOP_SUDDEN) 'DSTP([ch], 1, control)
 	End Sub
 	
 	'――――定量＋駆動開始ボタンイベント処理――――
@@ -90,7 +90,7 @@ Friend Class Form1
         '出力パルス数セット
         MC8000P_DLL.Nmc_Pulse_VB(gBoardNo, Index, 1, lPulse) 'DP([ch], 1, out_pulse)
         '+(ｲﾆｼｬﾙ速度0 1ch)定量駆動指令
-        MC8000P_DLL.Nmc_Command(gBoardNo, Index, 1, 32) 'DRP(1, control)
+        MC8000P_DLL.Nmc_Command(gBoardNo, Index, 1, MC8000P_DLL.CMD_F_DRV_P) 'DRP(1, control)
     End Sub
 	
 	'――――定量－駆動開始ボタンイベント処理――――
@@ -109,7 +109,7 @@ Friend Class Form1
         '出力パルス数セット
         MC8000P_DLL.Nmc_Pulse_VB(gBoardNo, Index, 1, lPulse) 'DP([ch], 1, out_pulse)
         '-(ｲﾆｼｬﾙ速度0 1ch)定量駆動指令
-        MC8000P_DLL.Nmc_Command(gBoardNo, Index, 1, 33) 'DRM(1, control)
+        MC8000P_DLL.Nmc_Command(gBoardNo, Index, 1, MC8000P_DLL.CMD_F_DRV_M) 'DRM(1, control)
     End Sub
 	
 #End Region
