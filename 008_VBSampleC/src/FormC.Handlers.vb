@@ -52,11 +52,11 @@ Partial Friend Class FormC
 		' The button index is the board number; every drive uses IC 0, axis 1.
 		No = Index
 		IcNo = 0
-		Axis = 1
+		Axis = AXIS_X
 
 		' The count is written before the command so the command runs with the entered count.
 		Nmc_Pulse_VB(No, IcNo, Axis, PulseData)
-		Nmc_Command(No, IcNo, Axis, 32)
+		Nmc_Command(No, IcNo, Axis, CMD_F_DRV_P)
 
 	End Sub
 
@@ -76,11 +76,11 @@ Partial Friend Class FormC
 
 		No = Index
 		IcNo = 0
-		Axis = 1
+		Axis = AXIS_X
 
 		Nmc_Pulse_VB(No, IcNo, Axis, PulseData)
 		' Same setup as the plus button; only the command code differs.
-		Nmc_Command(No, IcNo, Axis, 33)
+		Nmc_Command(No, IcNo, Axis, CMD_F_DRV_M)
 		
 	End Sub
 	
@@ -93,13 +93,13 @@ Partial Friend Class FormC
 
 		No = Index
 		IcNo = 0
-		Axis = 1
+		Axis = AXIS_X
 
 		' Stop takes no pulse count, so only the command is sent.
-		Nmc_Command(No, IcNo, Axis, 39)
+		Nmc_Command(No, IcNo, Axis, CMD_STOP_SUDDEN)
 	End Sub
 
-	Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+	Private Sub FormC_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
 		'ボード情報初期化
 		InitBdInfo()
@@ -132,7 +132,7 @@ Partial Friend Class FormC
 		CmdDrvStop(BoardNo).Enabled = bEnable
 	End Sub
 	
-	Private Sub CmdDrvMns_Closed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Closed
+	Private Sub FormC_Closed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Closed
 		' The timer stops first so no tick reads a board while it is being reset or closed.
 		Timer1.Enabled = False '制御を中止する
 

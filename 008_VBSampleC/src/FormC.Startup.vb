@@ -15,9 +15,9 @@ Partial Friend Class FormC
 
     ''' <summary>
     ''' VB gives the upper bound, so this holds 17 flags, indices 0 to 16, all False at start; the
-    ''' axis controls are numbered 0 to 15.
+    ''' board controls are numbered 0 to 15.
     ''' </summary>
-    Dim gBdOpenFlg(16) As Boolean
+    Dim gBdOpenFlg(MAX_BD_CNT) As Boolean
 
     <System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
         MyBase.New()
@@ -58,7 +58,7 @@ Partial Friend Class FormC
         MyBase.Dispose(Disposing)
     End Sub
     ''' <summary>
-    ''' The suffix is the axis number; each axis has a stop, plus and minus button and a pulse box
+    ''' The suffix is the board number; each board has a stop, plus and minus button and a pulse box
     ''' with the same suffix.
     ''' </summary>
     Public WithEvents _CmdDrvStop_15 As System.Windows.Forms.Button
