@@ -35,11 +35,11 @@ Partial Friend Class Form1
 		End If
 	End Function
 	Private Function CheckSpeed(ByVal SpeedStr As String) As Boolean
-		Dim temp1 As Integer
+		Dim Speed As Integer
 		' The Double from Val is rounded when it is assigned to Integer. For example, 8000.4
 		' becomes 8000 and passes, while 0.4 becomes 0 and fails.
-		temp1 = Val(SpeedStr)
-		If temp1 < 1 Or temp1 > 8000 Then
+		Speed = Val(SpeedStr)
+		If Speed < 1 Or Speed > 8000 Then
 			MsgBox("速度が範囲外です。速度は、1～8000です。")
 			CheckSpeed = False
 		Else
@@ -58,9 +58,9 @@ Partial Friend Class Form1
 		' Nmc_Speed gets the Val of the text again, not the rounded value that CheckSpeed tested.
 		Nmc_Speed(0, 8, Val(TEXT_U_SPD.Text)) 'スピード設定
 		Nmc_Pulse_VB(0, 8, Val(TEXT_U_PLS.Text)) '距離設定
-		' The M handlers send 33 and the P handlers send 32. Otherwise each pair of handlers is
-		' the same.
-		Nmc_Command(0, 8, 33)
+		' The M handlers send CMD_F_DRV_M and the P handlers CMD_F_DRV_P. Otherwise each pair of
+		' handlers is the same.
+		Nmc_Command(0, 8, CMD_F_DRV_M)
 	End Sub
 	'============================================================================
 	' M-ServoドライバーデータのシミュレーションRUN(U相)
@@ -70,7 +70,7 @@ Partial Friend Class Form1
 		If Not CheckPulse(TEXT_U_PLS.Text) Then Exit Sub
 		Nmc_Speed(0, 8, Val(TEXT_U_SPD.Text)) 'スピード設定
 		Nmc_Pulse_VB(0, 8, Val(TEXT_U_PLS.Text)) '距離設定
-		Nmc_Command(0, 8, 32)
+		Nmc_Command(0, 8, CMD_F_DRV_P)
 	End Sub
 	'============================================================================
 	' M-ServoドライバーデータのシミュレーションRUN(X相)
@@ -82,7 +82,7 @@ Partial Friend Class Form1
 		' values.
 		Nmc_Speed(0, 1, Val(TEXT_X_SPD.Text)) 'スピード設定
         Nmc_Pulse_VB(0, 1, Val(TEXT_X_PLS.Text)) '距離設定
-		Nmc_Command(0, 1, 33)
+		Nmc_Command(0, 1, CMD_F_DRV_M)
 	End Sub
 	'============================================================================
 	' M-ServoドライバーデータのシミュレーションRUN(X相)
@@ -92,7 +92,7 @@ Partial Friend Class Form1
 		If Not CheckPulse(TEXT_X_PLS.Text) Then Exit Sub
 		Nmc_Speed(0, 1, Val(TEXT_X_SPD.Text)) 'スピード設定
         Nmc_Pulse_VB(0, 1, Val(TEXT_X_PLS.Text)) '距離設定
-		Nmc_Command(0, 1, 32)
+		Nmc_Command(0, 1, CMD_F_DRV_P)
 	End Sub
 	'============================================================================
 	' M-ServoドライバーデータのシミュレーションRUN(Y相)
@@ -102,7 +102,7 @@ Partial Friend Class Form1
 		If Not CheckPulse(TEXT_Y_PLS.Text) Then Exit Sub
 		Nmc_Speed(0, 2, Val(TEXT_Y_SPD.Text)) 'スピード設定
         Nmc_Pulse_VB(0, 2, Val(TEXT_Y_PLS.Text)) '距離設定
-		Nmc_Command(0, 2, 33)
+		Nmc_Command(0, 2, CMD_F_DRV_M)
 	End Sub
 	'============================================================================
 	' M-ServoドライバーデータのシミュレーションRUN(Y相)
@@ -112,7 +112,7 @@ Partial Friend Class Form1
 		If Not CheckPulse(TEXT_Y_PLS.Text) Then Exit Sub
 		Nmc_Speed(0, 2, Val(TEXT_Y_SPD.Text)) 'スピード設定
         Nmc_Pulse_VB(0, 2, Val(TEXT_Y_PLS.Text)) '距離設定
-		Nmc_Command(0, 2, 32)
+		Nmc_Command(0, 2, CMD_F_DRV_P)
 	End Sub
 	'============================================================================
 	' M-ServoドライバーデータのシミュレーションRUN(Z相)
@@ -122,7 +122,7 @@ Partial Friend Class Form1
 		If Not CheckPulse(TEXT_Z_PLS.Text) Then Exit Sub
 		Nmc_Speed(0, 4, Val(TEXT_Z_SPD.Text)) 'スピード設定
         Nmc_Pulse_VB(0, 4, Val(TEXT_Z_PLS.Text)) '距離設定
-		Nmc_Command(0, 4, 33)
+		Nmc_Command(0, 4, CMD_F_DRV_M)
 	End Sub
 	'============================================================================
 	' M-ServoドライバーデータのシミュレーションRUN(Z相)
@@ -132,32 +132,32 @@ Partial Friend Class Form1
 		If Not CheckPulse(TEXT_Z_PLS.Text) Then Exit Sub
 		Nmc_Speed(0, 4, Val(TEXT_Z_SPD.Text)) 'スピード設定
         Nmc_Pulse_VB(0, 4, Val(TEXT_Z_PLS.Text)) '距離設定
-		Nmc_Command(0, 4, 32)
+		Nmc_Command(0, 4, CMD_F_DRV_P)
 	End Sub
 	'============================================================================
 	' STOPボタン(U相)
 	'============================================================================
 	Private Sub COMMAND_U_STOP_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_U_STOP.Click
 		' The stop command needs no speed or distance, so it is sent without checks.
-		Call Nmc_Command(0, 8, 38) '減速停止指令送信
+		Call Nmc_Command(0, 8, CMD_STOP_DEC) '減速停止指令送信
 	End Sub
 	'============================================================================
 	' STOPボタン(X相)
 	'============================================================================
 	Private Sub COMMAND_X_STOP_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_X_STOP.Click
-		Call Nmc_Command(0, 1, 38) '減速停止指令送信
+		Call Nmc_Command(0, 1, CMD_STOP_DEC) '減速停止指令送信
 	End Sub
 	'============================================================================
 	' STOPボタン(Y相)
 	'============================================================================
 	Private Sub COMMAND_Y_STOP_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_Y_STOP.Click
-		Call Nmc_Command(0, 2, 38) '減速停止指令送信
+		Call Nmc_Command(0, 2, CMD_STOP_DEC) '減速停止指令送信
 	End Sub
 	'============================================================================
 	' STOPボタン(Z相)
 	'============================================================================
 	Private Sub COMMAND_Z_STOP_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_Z_STOP.Click
-		Call Nmc_Command(0, 4, 38) '減速停止指令送信
+		Call Nmc_Command(0, 4, CMD_STOP_DEC) '減速停止指令送信
 	End Sub
 	'-----------------------------
 	' ロード時
@@ -182,10 +182,10 @@ Partial Friend Class Form1
 	''' These caches start at 0. A register that reads 0 on the first tick therefore leaves its
 	''' label with the text it had at startup.
 	''' </summary>
-	Dim z_lyp As Integer
-	Dim x_lyp As Integer
-	Dim y_lyp As Integer
-	Dim u_lyp As Integer
+	Dim z_lp As Integer
+	Dim x_lp As Integer
+	Dim y_lp As Integer
+	Dim u_lp As Integer
 	Dim all_rr4 As Integer
 	Dim all_rr0 As Integer
 	Dim all_rr5 As Integer
@@ -234,9 +234,9 @@ Partial Friend Class Form1
 		' The position is shown as a signed decimal number, not as a bit pattern like the status
 		' registers.
 		tmp2 = Nmc_ReadLp(0, 1)
-		If tmp2 <> x_lyp Then
+		If tmp2 <> x_lp Then
 			LABEL_X_LP.Text = CStr(tmp2)
-			x_lyp = tmp2
+			x_lp = tmp2
 		End If
 
 		'Y軸---------------------
@@ -251,9 +251,9 @@ Partial Friend Class Form1
 			y_rr2 = tmp1
 		End If
 		tmp2 = Nmc_ReadLp(0, 2)
-		If tmp2 <> y_lyp Then
+		If tmp2 <> y_lp Then
 			LABEL_Y_LP.Text = CStr(tmp2)
-			y_lyp = tmp2
+			y_lp = tmp2
 		End If
 
 		'Z軸---------------------
@@ -268,9 +268,9 @@ Partial Friend Class Form1
 			z_rr2 = tmp1
 		End If
 		tmp2 = Nmc_ReadLp(0, 4)
-		If tmp2 <> z_lyp Then
+		If tmp2 <> z_lp Then
 			LABEL_Z_LP.Text = CStr(tmp2)
-			z_lyp = tmp2
+			z_lp = tmp2
 		End If
 
 		'U軸---------------------
@@ -285,9 +285,9 @@ Partial Friend Class Form1
 			u_rr2 = tmp1
 		End If
 		tmp2 = Nmc_ReadLp(0, 8)
-		If tmp2 <> u_lyp Then
+		If tmp2 <> u_lp Then
 			LABEL_U_LP.Text = CStr(tmp2)
-			u_lyp = tmp2
+			u_lp = tmp2
 		End If
 	End Sub
 	'=================================
