@@ -211,7 +211,7 @@ Friend Class Form1
 
         ' ＸとＹの２軸を設定する
         Dim iAxis As Integer
-        iAxis = MakeIp2Axis(0, 1)
+        iAxis = MakeIp2Axis(IP_X, IP_Y)
 
         '制御レジスタ５を設定
         MC8043P_DLL.Nmc_WriteReg5(0, iAxis)
@@ -261,7 +261,7 @@ Friend Class Form1
 
         ' ＸとＺの２軸を設定する
         Dim iAxis As Integer
-        iAxis = MakeIp2Axis(0, 1)
+        iAxis = MakeIp2Axis(IP_X, IP_Y)
 
         '制御レジスタ５を設定
         MC8043P_DLL.Nmc_WriteReg5(0, iAxis)
@@ -317,7 +317,7 @@ Friend Class Form1
 
         'X,Y,Zを設定する
         Dim iAxis As Integer
-        iAxis = MakeIp3Axis(0, 1, 2)
+        iAxis = MakeIp3Axis(IP_X, IP_Y, IP_Z)
 
         '制御レジスタ５を設定
         MC8043P_DLL.Nmc_WriteReg5(0, iAxis)
@@ -377,7 +377,7 @@ Friend Class Form1
 
         ' ＸとＹの２軸を設定する
         Dim iAxis As Integer
-        iAxis = MakeIp2Axis(0, 1)
+        iAxis = MakeIp2Axis(IP_X, IP_Y)
 
         '制御レジスタ５を設定
         MC8043P_DLL.Nmc_WriteReg5(0, iAxis)
@@ -448,7 +448,7 @@ Friend Class Form1
 
         ' ＸとＺの２軸を設定する
         Dim iAxis As Integer
-        iAxis = MakeIp2Axis(0, 1)
+        iAxis = MakeIp2Axis(IP_X, IP_Y)
 
         '制御レジスタ５を設定
         MC8043P_DLL.Nmc_WriteReg5(0, iAxis)
@@ -501,7 +501,7 @@ Friend Class Form1
 
         ' X,Y,Zを設定する
         Dim iAxis As Integer
-        iAxis = MakeIp3Axis(0, 1, 2)
+        iAxis = MakeIp3Axis(IP_X, IP_Y, IP_Z)
 
         '制御レジスタ５を設定
         MC8043P_DLL.Nmc_WriteReg5(0, iAxis)
@@ -753,12 +753,12 @@ Friend Class Form1
 
         'ユーザー定義メッセージを受け取ったらステータスエラーをチェック
         Select Case m.Msg
-            ' 1025 and 1026 are WM_USER+1 and WM_USER+2, where WM_USER is &H400. These are the
+            ' WM_BP_END and WM_CIP_END are WM_USER+1 and WM_USER+2, where WM_USER is &H400. These are the
             ' messages the _BG calls post to the handle passed in, with the status in LParam.
-            Case 1025
+            Case MC8043P_DLL.WM_BP_END
                 'ＢＰ補間エラー
                 CheckStatus_BP(m.LParam.ToInt32)
-            Case 1026
+            Case MC8043P_DLL.WM_CIP_END
                 'ＣＩＰ補間エラー
                 CheckStatus_CIP(m.LParam.ToInt32)
 

@@ -71,26 +71,18 @@ Module Module1
     '　2軸ＩＰコードを作成する関数
     Public Function MakeIp2Axis(ByVal Axis1 As Integer, ByVal Axis2 As Integer) As Integer
 
-        Dim nCode As Integer
-
         ' Packs each axis number into a 2-bit field: Axis1 in bits 0-1 and Axis2 in bits 2-3. Axis
         ' numbers must be 0 to 3 (IP_X to IP_U), or the fields overlap. Example: IP_X, IP_Z gives
         ' 0 Or 8 = 8.
-        nCode = Axis1 Or (Axis2 * 4)
-
-        MakeIp2Axis = nCode
+        MakeIp2Axis = Axis1 Or (Axis2 * 4)
 
     End Function
 
     '　3軸ＩＰコードを作成する関数
     Public Function MakeIp3Axis(ByVal Axis1 As Integer, ByVal Axis2 As Integer, ByVal Axis3 As Integer) As Integer
 
-        Dim nCode As Integer
-
         ' Axis3 goes in bits 4-5. Example: IP_Y, IP_Z, IP_U gives 1 Or 8 Or 48 = 57.
-        nCode = Axis1 Or (Axis2 * 4) Or (Axis3 * 16)
-
-        MakeIp3Axis = nCode
+        MakeIp3Axis = Axis1 Or (Axis2 * 4) Or (Axis3 * 16)
 
     End Function
 
