@@ -80,7 +80,7 @@ Friend Class Form1
         Call Nmc_Lp(gBoardNo, AXIS_Y Or AXIS_Z, 0)
         Call Nmc_SyncMode(gBoardNo, AXIS_Y, &H2001, 0)
         Call Nmc_SyncMode(gBoardNo, AXIS_Z, 0, 1)
-        Call Nmc_Command(gBoardNo, AXIS_Y, &H20)
+        Call Nmc_Command(gBoardNo, AXIS_Y, CMD_F_DRV_P)
 
     End Sub
     Private Sub COMMAND_BUTTON_EXP2_RUN_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_EXP2_RUN.Click
@@ -102,8 +102,8 @@ Friend Class Form1
         Call Nmc_Lp(gBoardNo, AXIS_X, 0)
         Call Nmc_SyncMode(gBoardNo, AXIS_X, &H6004, 0)
         Call Nmc_SyncMode(gBoardNo, AXIS_Y Or AXIS_Z, 0, &H10)
-        Call Nmc_Command(gBoardNo, AXIS_Y Or AXIS_Z, &H22)
-        Call Nmc_Command(gBoardNo, AXIS_X, &H21)
+        Call Nmc_Command(gBoardNo, AXIS_Y Or AXIS_Z, CMD_C_DRV_P)
+        Call Nmc_Command(gBoardNo, AXIS_X, CMD_F_DRV_M)
 
     End Sub
 
@@ -122,7 +122,7 @@ Friend Class Form1
         ' zeroed first, so the sync buffer labels show positions measured from zero.
         Call Nmc_SyncMode(gBoardNo, AXIS_X, &H6080, &H40)
         Call Nmc_SyncMode(gBoardNo, AXIS_Y Or AXIS_Z, 0, &H40)
-        Call Nmc_Command(gBoardNo, AXIS_X Or AXIS_Y Or AXIS_Z, &H22)
+        Call Nmc_Command(gBoardNo, AXIS_X Or AXIS_Y Or AXIS_Z, CMD_C_DRV_P)
 
     End Sub
 
@@ -143,7 +143,7 @@ Friend Class Form1
         Call Nmc_SyncMode(gBoardNo, AXIS_X, &H20, &H402)
         Call Nmc_WriteReg6(gBoardNo, 5000)
         Call Nmc_WriteReg7(gBoardNo, 0)
-        Call Nmc_Command(gBoardNo, AXIS_X, &H20)
+        Call Nmc_Command(gBoardNo, AXIS_X, CMD_F_DRV_P)
 
     End Sub
     ''' <summary>
@@ -153,7 +153,7 @@ Friend Class Form1
     Private Sub COMMAND_BUTTON_STOP_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_STOP.Click
         ' \[\e$BCf;_\e(B/\[\e$B=*N;\e(B
         Call Nmc_SyncMode(gBoardNo, AXIS_ALL, 0, 0)
-        Call Nmc_Command(gBoardNo, AXIS_ALL, &H26)
+        Call Nmc_Command(gBoardNo, AXIS_ALL, CMD_STOP_DEC)
         Call SetButtonStateForIdle()
     End Sub
     ''' <summary>

@@ -19,7 +19,7 @@ Public Class FormI
             gBdOpenFlg = True
 
             'MC8581Pであるか確認します。
-            If (gDeviceID <> -22519) Then
+            If (gDeviceID <> ID_MC8581P) Then
                 ' Any other device ID shows this message and ends the program with End, so the
                 ' timer is never started on an unexpected board.
                 MsgBox("このボードはMC8581Pではありません。" & _
@@ -76,19 +76,19 @@ Public Class FormI
         Static DrvSpeedBACK8_CH1 As Integer
 
         Static RR0BACK2_CH1 As Integer
-        Static LogcAxis1_BACK As Integer
+        Static RR2Axis1_BACK As Integer
         Static StsAxis1_BACK As Integer
         Static LogpAxis1_BACK As Integer
         Static DrvSpeed1_BACK As Integer
-        Static LogcAxis2_BACK As Integer
+        Static RR2Axis2_BACK As Integer
         Static StsAxis2_BACK As Integer
         Static LogpAxis2_BACK As Integer
         Static DrvSpeed2_BACK As Integer
-        Static LogcAxis4_BACK As Integer
+        Static RR2Axis4_BACK As Integer
         Static StsAxis4_BACK As Integer
         Static LogpAxis4_BACK As Integer
         Static DrvSpeed4_BACK As Integer
-        Static LogcAxis8_BACK As Integer
+        Static RR2Axis8_BACK As Integer
         Static StsAxis8_BACK As Integer
         Static LogpAxis8_BACK As Integer
         Static DrvSpeed8_BACK As Integer
@@ -235,9 +235,9 @@ Public Class FormI
         rc = Nmc_ReadLp(0, 1, 1)
         result2 = Nmc_ReadSpeed(0, 1, 1)
         'RR2:InterruptSTS(Ｘ軸)の更新
-        If (reg2 <> LogcAxis1_BACK) Then
+        If (reg2 <> RR2Axis1_BACK) Then
             Label_X_RR2_B.Text = ChgStrFromInt(reg2)
-            LogcAxis1_BACK = reg2
+            RR2Axis1_BACK = reg2
         End If
         'RR3:DriveSTS(Ｘ軸)の更新
         If (reg3 <> StsAxis1_BACK) Then
@@ -261,9 +261,9 @@ Public Class FormI
         rc = Nmc_ReadLp(0, 1, 2)
         result2 = Nmc_ReadSpeed(0, 1, 2)
         'RR2:InterruptSTS(Y軸)の更新
-        If (reg2 <> LogcAxis2_BACK) Then
+        If (reg2 <> RR2Axis2_BACK) Then
             Label_Y_RR2_B.Text = ChgStrFromInt(reg2)
-            LogcAxis2_BACK = reg2
+            RR2Axis2_BACK = reg2
         End If
         'RR3:DriveSTS(Y軸)の更新
         If (reg3 <> StsAxis2_BACK) Then
@@ -287,9 +287,9 @@ Public Class FormI
         rc = Nmc_ReadLp(0, 1, 4)
         result2 = Nmc_ReadSpeed(0, 1, 4)
         'RR2:InterruptSTS(Ｚ軸)の更新
-        If (reg2 <> LogcAxis4_BACK) Then
+        If (reg2 <> RR2Axis4_BACK) Then
             Label_Z_RR2_B.Text = ChgStrFromInt(reg2)
-            LogcAxis4_BACK = reg2
+            RR2Axis4_BACK = reg2
         End If
         'RR3:DriveSTS(Ｚ軸)の更新
         If (reg3 <> StsAxis4_BACK) Then
@@ -313,9 +313,9 @@ Public Class FormI
         rc = Nmc_ReadLp(0, 1, 8)
         result2 = Nmc_ReadSpeed(0, 1, 8)
         'RR2:InterruptSTS(Ｕ軸)の更新
-        If (reg2 <> LogcAxis8_BACK) Then
+        If (reg2 <> RR2Axis8_BACK) Then
             Label_U_RR2_B.Text = ChgStrFromInt(reg2)
-            LogcAxis8_BACK = reg2
+            RR2Axis8_BACK = reg2
         End If
         'RR3:DriveSTS(Ｕ軸)の更新
         If (reg3 <> StsAxis8_BACK) Then
