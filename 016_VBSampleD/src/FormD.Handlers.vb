@@ -67,24 +67,24 @@ Partial Friend Class FormD
 
         ' The control array index is passed to Nmc_* as the second argument, the same slot the
         ' timer fills with the IC number. Index 0 is the A set and index 1 the B set.
-        Dim iAxis As Short ' 軸番号
+        Dim IcNo As Short ' IC番号
 
         ' COMMAND_BUTTON_X_RUN[Index]
-        iAxis = COMMAND_BUTTON_X_RUN_M.GetIndex(eventSender)
+        IcNo = COMMAND_BUTTON_X_RUN_M.GetIndex(eventSender)
 
         '入力チェック
-        If CheckSpeed(TEXT_X_SPD(iAxis).Text) = True Then
+        If CheckSpeed(TEXT_X_SPD(IcNo).Text) = True Then
             ' Nothing is sent unless both checks pass. The speed check runs first, so at most one
             ' message appears.
-            If CheckPulse(TEXT_X_PLS(iAxis).Text) = True Then
+            If CheckPulse(TEXT_X_PLS(IcNo).Text) = True Then
                 ' Speed and distance are written before the start command so the move uses the
                 ' values just entered. The third argument 1 is the X axis bit. Y, Z and U use 2, 4
                 ' and 8.
-                Call Nmc_Speed(0, iAxis, 1, Val(TEXT_X_SPD(iAxis).Text))
-                Call Nmc_Pulse_VB(0, iAxis, 1, Val(TEXT_X_PLS(iAxis).Text))
-                ' The "-" buttons send 33 and the "+" buttons send 32. That is the only difference
-                ' between each pair of handlers.
-                Call Nmc_Command(0, iAxis, 1, 33)
+                Call Nmc_Speed(0, IcNo, 1, Val(TEXT_X_SPD(IcNo).Text))
+                Call Nmc_Pulse_VB(0, IcNo, 1, Val(TEXT_X_PLS(IcNo).Text))
+                ' The "-" buttons send CMD_F_DRV_M and the "+" buttons CMD_F_DRV_P. That is the only
+                ' difference between each pair of handlers.
+                Call Nmc_Command(0, IcNo, 1, CMD_F_DRV_M)
             End If
         End If
 
@@ -98,17 +98,17 @@ Partial Friend Class FormD
          ByVal eventSender As System.Object, _
          ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_X_RUN_P.Click
 
-        Dim iAxis As Short ' 軸番号
+        Dim IcNo As Short ' IC番号
 
         ' COMMAND_BUTTON_X_RUN[Index]
-        iAxis = COMMAND_BUTTON_X_RUN_P.GetIndex(eventSender)
+        IcNo = COMMAND_BUTTON_X_RUN_P.GetIndex(eventSender)
 
         '入力チェック
-        If CheckSpeed(TEXT_X_SPD(iAxis).Text) = True Then
-            If CheckPulse(TEXT_X_PLS(iAxis).Text) = True Then
-                Call Nmc_Speed(0, iAxis, 1, Val(TEXT_X_SPD(iAxis).Text))
-                Call Nmc_Pulse_VB(0, iAxis, 1, Val(TEXT_X_PLS(iAxis).Text))
-                Call Nmc_Command(0, iAxis, 1, 32)
+        If CheckSpeed(TEXT_X_SPD(IcNo).Text) = True Then
+            If CheckPulse(TEXT_X_PLS(IcNo).Text) = True Then
+                Call Nmc_Speed(0, IcNo, 1, Val(TEXT_X_SPD(IcNo).Text))
+                Call Nmc_Pulse_VB(0, IcNo, 1, Val(TEXT_X_PLS(IcNo).Text))
+                Call Nmc_Command(0, IcNo, 1, CMD_F_DRV_P)
             End If
         End If
 
@@ -122,17 +122,17 @@ Partial Friend Class FormD
          ByVal eventSender As System.Object, _
          ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_Y_RUN_M.Click
 
-        Dim iAxis As Short ' 軸番号
+        Dim IcNo As Short ' IC番号
 
         ' COMMAND_BUTTON_Y_RUN[Index]
-        iAxis = COMMAND_BUTTON_Y_RUN_M.GetIndex(eventSender)
+        IcNo = COMMAND_BUTTON_Y_RUN_M.GetIndex(eventSender)
 
         '入力チェック
-        If CheckSpeed(TEXT_Y_SPD(iAxis).Text) = True Then
-            If CheckPulse(TEXT_Y_PLS(iAxis).Text) = True Then
-                Call Nmc_Speed(0, iAxis, 2, Val(TEXT_Y_SPD(iAxis).Text))
-                Call Nmc_Pulse_VB(0, iAxis, 2, Val(TEXT_Y_PLS(iAxis).Text))
-                Call Nmc_Command(0, iAxis, 2, 33)
+        If CheckSpeed(TEXT_Y_SPD(IcNo).Text) = True Then
+            If CheckPulse(TEXT_Y_PLS(IcNo).Text) = True Then
+                Call Nmc_Speed(0, IcNo, 2, Val(TEXT_Y_SPD(IcNo).Text))
+                Call Nmc_Pulse_VB(0, IcNo, 2, Val(TEXT_Y_PLS(IcNo).Text))
+                Call Nmc_Command(0, IcNo, 2, CMD_F_DRV_M)
             End If
         End If
 
@@ -146,17 +146,17 @@ Partial Friend Class FormD
          ByVal eventSender As System.Object, _
          ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_Y_RUN_P.Click
 
-        Dim iAxis As Short ' 軸番号
+        Dim IcNo As Short ' IC番号
 
         ' COMMAND_BUTTON_Y_RUN[Index]
-        iAxis = COMMAND_BUTTON_Y_RUN_P.GetIndex(eventSender)
+        IcNo = COMMAND_BUTTON_Y_RUN_P.GetIndex(eventSender)
 
         '入力チェック
-        If CheckSpeed(TEXT_Y_SPD(iAxis).Text) = True Then
-            If CheckPulse(TEXT_Y_PLS(iAxis).Text) = True Then
-                Call Nmc_Speed(0, iAxis, 2, Val(TEXT_Y_SPD(iAxis).Text))
-                Call Nmc_Pulse_VB(0, iAxis, 2, Val(TEXT_Y_PLS(iAxis).Text))
-                Call Nmc_Command(0, iAxis, 2, 32)
+        If CheckSpeed(TEXT_Y_SPD(IcNo).Text) = True Then
+            If CheckPulse(TEXT_Y_PLS(IcNo).Text) = True Then
+                Call Nmc_Speed(0, IcNo, 2, Val(TEXT_Y_SPD(IcNo).Text))
+                Call Nmc_Pulse_VB(0, IcNo, 2, Val(TEXT_Y_PLS(IcNo).Text))
+                Call Nmc_Command(0, IcNo, 2, CMD_F_DRV_P)
             End If
         End If
 
@@ -170,17 +170,17 @@ Partial Friend Class FormD
          ByVal eventSender As System.Object, _
          ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_Z_RUN_M.Click
 
-        Dim iAxis As Short ' 軸番号
+        Dim IcNo As Short ' IC番号
 
         ' COMMAND_BUTTON_Z_RUN[Index]
-        iAxis = COMMAND_BUTTON_Z_RUN_M.GetIndex(eventSender)
+        IcNo = COMMAND_BUTTON_Z_RUN_M.GetIndex(eventSender)
 
         '入力チェック
-        If CheckSpeed(TEXT_Z_SPD(iAxis).Text) = True Then
-            If CheckPulse(TEXT_Z_PLS(iAxis).Text) = True Then
-                Call Nmc_Speed(0, iAxis, 4, Val(TEXT_Z_SPD(iAxis).Text))
-                Call Nmc_Pulse_VB(0, iAxis, 4, Val(TEXT_Z_PLS(iAxis).Text))
-                Call Nmc_Command(0, iAxis, 4, 33)
+        If CheckSpeed(TEXT_Z_SPD(IcNo).Text) = True Then
+            If CheckPulse(TEXT_Z_PLS(IcNo).Text) = True Then
+                Call Nmc_Speed(0, IcNo, 4, Val(TEXT_Z_SPD(IcNo).Text))
+                Call Nmc_Pulse_VB(0, IcNo, 4, Val(TEXT_Z_PLS(IcNo).Text))
+                Call Nmc_Command(0, IcNo, 4, CMD_F_DRV_M)
             End If
         End If
 
@@ -195,17 +195,17 @@ Partial Friend Class FormD
          ByVal eventSender As System.Object, _
          ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_Z_RUN_P.Click
 
-        Dim iAxis As Short ' 軸番号
+        Dim IcNo As Short ' IC番号
 
         ' COMMAND_BUTTON_Z_RUN[Index]
-        iAxis = COMMAND_BUTTON_Z_RUN_P.GetIndex(eventSender)
+        IcNo = COMMAND_BUTTON_Z_RUN_P.GetIndex(eventSender)
 
         '入力チェック
-        If CheckSpeed(TEXT_Z_SPD(iAxis).Text) = True Then
-            If CheckPulse(TEXT_Z_PLS(iAxis).Text) = True Then
-                Call Nmc_Speed(0, iAxis, 4, Val(TEXT_Z_SPD(iAxis).Text))
-                Call Nmc_Pulse_VB(0, iAxis, 4, Val(TEXT_Z_PLS(iAxis).Text))
-                Call Nmc_Command(0, iAxis, 4, 32)
+        If CheckSpeed(TEXT_Z_SPD(IcNo).Text) = True Then
+            If CheckPulse(TEXT_Z_PLS(IcNo).Text) = True Then
+                Call Nmc_Speed(0, IcNo, 4, Val(TEXT_Z_SPD(IcNo).Text))
+                Call Nmc_Pulse_VB(0, IcNo, 4, Val(TEXT_Z_PLS(IcNo).Text))
+                Call Nmc_Command(0, IcNo, 4, CMD_F_DRV_P)
             End If
         End If
 
@@ -219,17 +219,17 @@ Partial Friend Class FormD
          ByVal eventSender As System.Object, _
          ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_U_RUN_M.Click
 
-        Dim iAxis As Short ' 軸番号
+        Dim IcNo As Short ' IC番号
 
         ' COMMAND_BUTTON_U_RUN[Index]
-        iAxis = COMMAND_BUTTON_U_RUN_M.GetIndex(eventSender)
+        IcNo = COMMAND_BUTTON_U_RUN_M.GetIndex(eventSender)
 
         '入力チェック
-        If CheckSpeed(TEXT_U_SPD(iAxis).Text) = True Then
-            If CheckPulse(TEXT_U_PLS(iAxis).Text) = True Then
-                Call Nmc_Speed(0, iAxis, 8, Val(TEXT_U_SPD(iAxis).Text))
-                Call Nmc_Pulse_VB(0, iAxis, 8, Val(TEXT_U_PLS(iAxis).Text))
-                Call Nmc_Command(0, iAxis, 8, 33)
+        If CheckSpeed(TEXT_U_SPD(IcNo).Text) = True Then
+            If CheckPulse(TEXT_U_PLS(IcNo).Text) = True Then
+                Call Nmc_Speed(0, IcNo, 8, Val(TEXT_U_SPD(IcNo).Text))
+                Call Nmc_Pulse_VB(0, IcNo, 8, Val(TEXT_U_PLS(IcNo).Text))
+                Call Nmc_Command(0, IcNo, 8, CMD_F_DRV_M)
             End If
         End If
 
@@ -244,17 +244,17 @@ Partial Friend Class FormD
          ByVal eventSender As System.Object, _
          ByVal eventArgs As System.EventArgs) Handles COMMAND_BUTTON_U_RUN_P.Click
 
-        Dim iAxis As Short ' 軸番号
+        Dim IcNo As Short ' IC番号
 
         ' COMMAND_BUTTON_U_RUN[Index]
-        iAxis = COMMAND_BUTTON_U_RUN_P.GetIndex(eventSender)
+        IcNo = COMMAND_BUTTON_U_RUN_P.GetIndex(eventSender)
 
         '入力チェック
-        If CheckSpeed(TEXT_U_SPD(iAxis).Text) = True Then
-            If CheckPulse(TEXT_U_PLS(iAxis).Text) = True Then
-                Call Nmc_Speed(0, iAxis, 8, Val(TEXT_U_SPD(iAxis).Text))
-                Call Nmc_Pulse_VB(0, iAxis, 8, Val(TEXT_U_PLS(iAxis).Text))
-                Call Nmc_Command(0, iAxis, 8, 32)
+        If CheckSpeed(TEXT_U_SPD(IcNo).Text) = True Then
+            If CheckPulse(TEXT_U_PLS(IcNo).Text) = True Then
+                Call Nmc_Speed(0, IcNo, 8, Val(TEXT_U_SPD(IcNo).Text))
+                Call Nmc_Pulse_VB(0, IcNo, 8, Val(TEXT_U_PLS(IcNo).Text))
+                Call Nmc_Command(0, IcNo, 8, CMD_F_DRV_P)
             End If
         End If
 
@@ -268,13 +268,13 @@ Partial Friend Class FormD
          ByVal eventSender As System.Object, _
          ByVal eventArgs As System.EventArgs) Handles COMMAND_X_STOP.Click
 
-        Dim iAxis As Short ' 軸番号
+        Dim IcNo As Short ' IC番号
 
-        iAxis = COMMAND_X_STOP.GetIndex(eventSender)
+        IcNo = COMMAND_X_STOP.GetIndex(eventSender)
 
         ' Command 38 goes only to this axis bit on the IC chosen by the button index. The other
         ' axes keep running.
-        Call Nmc_Command(0, iAxis, 1, 38)
+        Call Nmc_Command(0, IcNo, 1, CMD_STOP_DEC)
 
     End Sub
 
@@ -286,11 +286,11 @@ Partial Friend Class FormD
          ByVal eventSender As System.Object, _
          ByVal eventArgs As System.EventArgs) Handles COMMAND_Y_STOP.Click
 
-        Dim iAxis As Short ' 軸番号
+        Dim IcNo As Short ' IC番号
 
-        iAxis = COMMAND_Y_STOP.GetIndex(eventSender)
+        IcNo = COMMAND_Y_STOP.GetIndex(eventSender)
 
-        Call Nmc_Command(0, iAxis, 2, 38)
+        Call Nmc_Command(0, IcNo, 2, CMD_STOP_DEC)
 
     End Sub
 
@@ -302,11 +302,11 @@ Partial Friend Class FormD
          ByVal eventSender As System.Object, _
          ByVal eventArgs As System.EventArgs) Handles COMMAND_Z_STOP.Click
 
-        Dim iAxis As Short ' 軸番号
+        Dim IcNo As Short ' IC番号
 
-        iAxis = COMMAND_Z_STOP.GetIndex(eventSender)
+        IcNo = COMMAND_Z_STOP.GetIndex(eventSender)
 
-        Call Nmc_Command(0, iAxis, 4, 38)
+        Call Nmc_Command(0, IcNo, 4, CMD_STOP_DEC)
 
     End Sub
 
@@ -318,11 +318,11 @@ Partial Friend Class FormD
          ByVal eventSender As System.Object, _
          ByVal eventArgs As System.EventArgs) Handles COMMAND_U_STOP.Click
 
-        Dim iAxis As Short ' 軸番号
+        Dim IcNo As Short ' IC番号
 
-        iAxis = COMMAND_U_STOP.GetIndex(eventSender)
+        IcNo = COMMAND_U_STOP.GetIndex(eventSender)
 
-        Call Nmc_Command(0, iAxis, 8, 38)
+        Call Nmc_Command(0, IcNo, 8, CMD_STOP_DEC)
 
     End Sub
 
@@ -347,7 +347,7 @@ Partial Friend Class FormD
                 Call EnableCtrl_B(False)
             End If
             ' Only these two device IDs keep the port A/B/C checkboxes enabled.
-            If gDeviceID <> &HA07DS And gDeviceID <> &HA0D0S Then
+            If gDeviceID <> ID_MC8080P And gDeviceID <> ID_MC8082P Then
                 Call EnableCtrl_PortABC(False)
             End If
 

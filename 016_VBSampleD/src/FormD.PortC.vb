@@ -6,21 +6,21 @@ Partial Friend Class FormD
 
 
         'PortCに値を出力する
-        Static colVal As Integer
+        Static gPortC As Integer
 
         'PortC用のマスク値を設定
         Dim mask As Integer
-        ' Index 3 gives mask 8. Because colVal is Static, it keeps the other checkboxes' bits, so
+        ' Index 3 gives mask 8. Because gPortC is Static, it keeps the other checkboxes' bits, so
         ' each click rewrites the whole port value.
         mask = 2 ^ Index
         '押されたボタンの値を加減
         If CHECK_PortC(Index).Checked Then
-            colVal = colVal Or mask
+            gPortC = gPortC Or mask
         Else
-            colVal = colVal And Not (mask)
+            gPortC = gPortC And Not (mask)
         End If
         'Module1.bas:MC_Out_PortCを使ってPortCに出力
-        MC_Out_PortC(0, colVal)
+        MC_Out_PortC(0, gPortC)
 
     End Sub
 

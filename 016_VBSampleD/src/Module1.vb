@@ -38,14 +38,14 @@ Module Module1
     Public Sub InitBdInfo()
         ' The S suffix makes each ID a Short, so it compares directly with the Short ID read from
         ' the board.
-        gBdInfo(0).DeviceID = &HA0A2S                 'MC8043P
+        gBdInfo(0).DeviceID = ID_MC8043P                 'MC8043P
         gBdInfo(0).BoardName = "MC8043P"
         gBdInfo(0).IcName = IC_MCX314AS
         gBdInfo(0).IcCnt = 1
 
         gBdInfo(0).PortA_Adr = &H0
 
-        gBdInfo(1).DeviceID = &HA07DS                 'MC8080P
+        gBdInfo(1).DeviceID = ID_MC8080P                 'MC8080P
         gBdInfo(1).BoardName = "MC8080P"
         gBdInfo(1).IcName = IC_MCX304
         gBdInfo(1).IcCnt = 2
@@ -53,7 +53,7 @@ Module Module1
         ' &H12.
         gBdInfo(1).PortA_Adr = &H10
 
-        gBdInfo(2).DeviceID = &HA0D0S                 'MC8082P
+        gBdInfo(2).DeviceID = ID_MC8082P                 'MC8082P
         gBdInfo(2).BoardName = "MC8082P"
         gBdInfo(2).IcName = IC_MCX304
         gBdInfo(2).IcCnt = 2
@@ -101,7 +101,7 @@ Module Module1
             Call Nmc_WriteReg1(No, idx, 15, 0)
             Call Nmc_WriteReg2(No, idx, 15, 0)
             ' Only the MC8080P and MC8082P IDs get a nonzero register 3 value; the MC8043P gets 0.
-            If gDeviceID = &HA07DS Or gDeviceID = &HA0D0S Then
+            If gDeviceID = ID_MC8080P Or gDeviceID = ID_MC8082P Then
                 Call Nmc_WriteReg3(No, idx, 15, &H4F00)
             Else
                 Call Nmc_WriteReg3(No, idx, 15, 0)
@@ -123,7 +123,7 @@ Module Module1
         Next idx
         ' Only those two boards have their ports cleared here; nothing is written to the MC8043P
         ' ports.
-        If gDeviceID = &HA07DS Or gDeviceID = &HA0D0S Then
+        If gDeviceID = ID_MC8080P Or gDeviceID = ID_MC8082P Then
             Call MC_Out_PortA(No, 0)
             Call MC_Out_PortB(No, 0)
             Call MC_Out_PortC(No, 0)
