@@ -26,7 +26,7 @@ Public Class FormJ
             gBdOpenFlg = True
 
             ''使用するモードであるか確認
-            If gIcName <> 2 Then
+            If gIcName <> IC_MCX514 Then
                 ' A model other than 2 only gets this warning, and the form keeps running.
                 msg = "このボードは" & gBoardName & "です。" & "このサンプルは使用できません。" & Environment.NewLine & "サンプルプログラムを終了して下さい。"
                 MsgBox(msg, MsgBoxStyle.Information, "注意")
@@ -67,7 +67,7 @@ Public Class FormJ
         ChgStrFromInt = tmpData
     End Function
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim Chln As Integer, tmpstr As Object
+        Dim Chln As Integer, RegData As Object
         Dim rtnVal, poldata As Integer
         ' The hold values are Static, so they keep their values between ticks and start at 0. A
         ' label is rewritten only when its reading changes, so a first reading of 0 leaves the
@@ -80,90 +80,90 @@ Public Class FormJ
         Static hold_CHLN As Integer
 
         '' 各種レジスタの表示
-        tmpstr = Nmc_ReadReg0(0, 0)
-        If tmpstr <> hold_REG0 Then
-            Label_RR0.Text = ChgStrFromInt(tmpstr)
-            hold_REG0 = tmpstr
+        RegData = Nmc_ReadReg0(0, 0)
+        If RegData <> hold_REG0 Then
+            Label_RR0.Text = ChgStrFromInt(RegData)
+            hold_REG0 = RegData
         End If
         '' 各種レジスタの表示
-        tmpstr = Nmc_ReadReg2(0, 0, 1)
+        RegData = Nmc_ReadReg2(0, 0, 1)
         ' Axis masks 1, 2, 4 and 8 select X, Y, Z and U in the reads from here on.
-        If tmpstr <> hold_REG2_XA Then
-            Label_X_RR2.Text = ChgStrFromInt(tmpstr)
-            hold_REG2_XA = tmpstr
+        If RegData <> hold_REG2_XA Then
+            Label_X_RR2.Text = ChgStrFromInt(RegData)
+            hold_REG2_XA = RegData
         End If
         '' 各種レジスタの表示
-        tmpstr = Nmc_ReadReg3P(0, 0, 1, 1)
-        If tmpstr <> hold_REG3_XA Then
-            Label_X_RR3.Text = ChgStrFromInt(tmpstr)
-            hold_REG3_XA = tmpstr
+        RegData = Nmc_ReadReg3P(0, 0, 1, 1)
+        If RegData <> hold_REG3_XA Then
+            Label_X_RR3.Text = ChgStrFromInt(RegData)
+            hold_REG3_XA = RegData
         End If
         '論理位置の表示
-        rtnVal = Nmc_ReadLp(CInt(0), 0, 1)
+        rtnVal = Nmc_ReadLp(0, 0, 1)
         If rtnVal <> hold_LP_XA Then
             Label_X_LP.Text = CStr(rtnVal)
             hold_LP_XA = rtnVal
         End If
 
         ''' ドライブ速度の表示
-        rtnVal = Nmc_ReadSpeed(CInt(0), 0, 1)
+        rtnVal = Nmc_ReadSpeed(0, 0, 1)
         If rtnVal <> hold_SPD_XA Then
             Label_SPD.Text = rtnVal
             hold_SPD_XA = rtnVal
         End If
 
         '' 各種レジスタの表示
-        tmpstr = Nmc_ReadReg2(0, 0, 2)
-        If tmpstr <> hold_REG2_YA Then
-            Label_Y_RR2.Text = ChgStrFromInt(tmpstr)
-            hold_REG2_YA = tmpstr
+        RegData = Nmc_ReadReg2(0, 0, 2)
+        If RegData <> hold_REG2_YA Then
+            Label_Y_RR2.Text = ChgStrFromInt(RegData)
+            hold_REG2_YA = RegData
         End If
         '' 各種レジスタの表示
-        tmpstr = Nmc_ReadReg3P(0, 0, 2, 1)
-        If tmpstr <> hold_REG3_YA Then
-            Label_Y_RR3.Text = ChgStrFromInt(tmpstr)
-            hold_REG3_YA = tmpstr
+        RegData = Nmc_ReadReg3P(0, 0, 2, 1)
+        If RegData <> hold_REG3_YA Then
+            Label_Y_RR3.Text = ChgStrFromInt(RegData)
+            hold_REG3_YA = RegData
         End If
         '論理位置の表示
-        rtnVal = Nmc_ReadLp(CInt(0), 0, 2)
+        rtnVal = Nmc_ReadLp(0, 0, 2)
         If rtnVal <> hold_LP_YA Then
             Label_Y_LP.Text = CStr(rtnVal)
             hold_LP_YA = rtnVal
         End If
 
         '' 各種レジスタの表示
-        tmpstr = Nmc_ReadReg2(0, 0, 4)
-        If tmpstr <> hold_REG2_ZA Then
-            Label_Z_RR2.Text = ChgStrFromInt(tmpstr)
-            hold_REG2_ZA = tmpstr
+        RegData = Nmc_ReadReg2(0, 0, 4)
+        If RegData <> hold_REG2_ZA Then
+            Label_Z_RR2.Text = ChgStrFromInt(RegData)
+            hold_REG2_ZA = RegData
         End If
         '' 各種レジスタの表示
-        tmpstr = Nmc_ReadReg3P(0, 0, 4, 1)
-        If tmpstr <> hold_REG3_ZA Then
-            Label_Z_RR3.Text = ChgStrFromInt(tmpstr)
-            hold_REG3_ZA = tmpstr
+        RegData = Nmc_ReadReg3P(0, 0, 4, 1)
+        If RegData <> hold_REG3_ZA Then
+            Label_Z_RR3.Text = ChgStrFromInt(RegData)
+            hold_REG3_ZA = RegData
         End If
         '論理位置の表示
-        rtnVal = Nmc_ReadLp(CInt(0), 0, 4)
+        rtnVal = Nmc_ReadLp(0, 0, 4)
         If rtnVal <> hold_LP_ZA Then
             Label_Z_LP.Text = CStr(rtnVal)
             hold_LP_ZA = rtnVal
         End If
 
         '' 各種レジスタの表示
-        tmpstr = Nmc_ReadReg2(0, 0, 8)
-        If tmpstr <> hold_REG2_UA Then
-            Label_U_RR2.Text = ChgStrFromInt(tmpstr)
-            hold_REG2_UA = tmpstr
+        RegData = Nmc_ReadReg2(0, 0, 8)
+        If RegData <> hold_REG2_UA Then
+            Label_U_RR2.Text = ChgStrFromInt(RegData)
+            hold_REG2_UA = RegData
         End If
         '' 各種レジスタの表示
-        tmpstr = Nmc_ReadReg3P(0, 0, 8, 1)
-        If tmpstr <> hold_REG3_UA Then
-            Label_U_RR3.Text = ChgStrFromInt(tmpstr)
-            hold_REG3_UA = tmpstr
+        RegData = Nmc_ReadReg3P(0, 0, 8, 1)
+        If RegData <> hold_REG3_UA Then
+            Label_U_RR3.Text = ChgStrFromInt(RegData)
+            hold_REG3_UA = RegData
         End If
         '論理位置の表示
-        rtnVal = Nmc_ReadLp(CInt(0), 0, 8)
+        rtnVal = Nmc_ReadLp(0, 0, 8)
         If rtnVal <> hold_LP_UA Then
             Label_U_LP.Text = CStr(rtnVal)
             hold_LP_UA = rtnVal
@@ -216,7 +216,7 @@ Public Class FormJ
         ' The end point (-3490, 19371) is about 10000 from the center (0, 10000), the same
         ' distance as (0, 0), so both lie on one circle.
         With ExtDataHL
-            .Direction = 1
+            .Direction = HL_DIR_CCW
             .Speed = 1000
             .CenterX = 0
             .CenterY = 10000
@@ -252,7 +252,7 @@ Public Class FormJ
 
         ' Unlike example 1, the end point is (0, 0) and HlNum is 7.
         With ExtDataHL
-            .Direction = 0
+            .Direction = HL_DIR_CW
             .Speed = 1000
             .CenterX = 0
             .CenterY = 10000
@@ -287,7 +287,7 @@ Public Class FormJ
         End With
 
         With ExtDataHL
-            .Direction = 1
+            .Direction = HL_DIR_CCW
             .Speed = 1000
             .CenterX = 0
             .CenterY = 10000
@@ -317,7 +317,7 @@ Public Class FormJ
 
     Private Sub CmdStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdStop.Click
         ' The command goes to axis mask 1 only, the same axis the timer checks for idle.
-        Nmc_Command(0, 0, 1, 87)
+        Nmc_Command(0, 0, 1, MC8500P_CMD_DRVFBRK)
     End Sub
 
     Private Sub SetButtonStateForRun()
@@ -346,25 +346,25 @@ Public Class FormJ
     Public Sub CheckStatus_HELI(ByRef Status As Integer)
 
         Select Case Status
-            Case 769
+            Case HL_START
             ' 769（正常終了）
-            Case 785
+            Case HL_CNT_ERR
                 '785（指定したデータ数が範囲外です）
                 MsgBox("指定したデータ数が範囲外です", MsgBoxStyle.Information, "ヘリカル補間")
 
-            Case 786
+            Case HL_PARAM_ERR
                 '786（引数の値が正しくありません）
                 MsgBox("引数の値が正しくありません", MsgBoxStyle.Information, "ヘリカル補間")
 
-            Case 787
+            Case HL_NOT_OPEN_ERR
                 '787（指定したボードがオープンされていません）
                 MsgBox("指定したボードがオープンされていません", MsgBoxStyle.Information, "ヘリカル補間")
 
-            Case 788
+            Case HL_FUNC_ERR
                 '788（使用できない関数を使用しました）
                 MsgBox("使用できない関数を使用しました", MsgBoxStyle.Information, "ヘリカル補間")
 
-            Case 789
+            Case HL_OTHER_ERR
                 '789（その他のエラーです）
                 MsgBox("その他のエラーです", MsgBoxStyle.Information, "ヘリカル補間")
 
