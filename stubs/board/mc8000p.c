@@ -8,7 +8,7 @@
 
 EXPORT int Nmc_Open(int no, int intrpt) { (void)intrpt; return m_open(no); }
 EXPORT int Nmc_Close(int no) { return m_close(no); }
-EXPORT int Nmc_CloseAll(void) { for (int i = 0; i < 16; i++) m_close(i); return 1; }
+EXPORT int Nmc_CloseAll(void) { for (int i = 0; i < NB; i++) m_close(i); return 1; }
 EXPORT int Nmc_GetBoardInfo(int no, unsigned short *id) { return m_boardinfo(no, id); }
 EXPORT void Nmc_OutPort(int no, int adr, int v) { m_outport(no, adr, v); }
 EXPORT int Nmc_InPort(int no, int adr) { return m_inport(no, adr); }

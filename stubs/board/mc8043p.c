@@ -9,7 +9,7 @@
 
 EXPORT int OpenMC8043P(int no) { return m_open(no); }
 EXPORT int CloseMC8043P(int no) { return m_close(no); }
-EXPORT int CloseAllMC8043P(void) { for (int i = 0; i < 16; i++) m_close(i); return 1; }
+EXPORT int CloseAllMC8043P(void) { for (int i = 0; i < NB; i++) m_close(i); return 1; }
 EXPORT void Nmc_Reset(int no) { m_reset(no, 0); }
 EXPORT void Nmc_Command(int no, int ax, int cmd) { m_command(no, 0, ax, cmd); }
 

@@ -15,7 +15,6 @@
 #include <unistd.h>
 #include "model.h"
 
-#define NB 16
 #define TWO_PI (2 * M_PI)
 #define EACH(axes) for (int k = 0; k < 4; k++) if ((axes) >> k & 1)
 
@@ -442,7 +441,7 @@ void m_command(int no, int ic, int axes, int cmd)
 
 /* ---- interpolation ---- */
 
-static void seg_len(Seg *s, double path, double p)
+static void seg_dur(Seg *s, double path, double p)
 {
     for (int k = 0; k < 4; k++)
         if (!(s->arc && (k == s->ai || k == s->aj)) && fabs(s->d[k]) > path) path = fabs(s->d[k]);
@@ -453,7 +452,7 @@ static void seg_line(Seg *s, double p)
 {
     double l = 0;
     for (int k = 0; k < 4; k++) l += s->d[k] * s->d[k];
-    seg_len(s, sqrt(l), p);
+    seg_dur(s, sqrt(l), p);
 }
 
 /* arc on axes i, j from the current point to (ex, ey) around the centre (cx, cy), all relative */
@@ -467,7 +466,7 @@ static void seg_arc(Seg *s, int i, int j, double cx, double cy, double ex, doubl
     sw = fmod((ccw ? a1 - s->a0 : s->a0 - a1) + 2 * TWO_PI, TWO_PI) + TWO_PI * turns;
     if (sw < 1e-9) sw = TWO_PI;
     s->sw = ccw ? sw : -sw;
-    seg_len(s, s->r * sw, p);
+    seg_dur(s, s->r * sw, p);
 }
 
 static void path_start(Ic *c, Seg *s, int n, int append)

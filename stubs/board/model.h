@@ -43,5 +43,6 @@ int m_inport(int no, int adr);
 /* m_icset / m_icget items */
 enum { I_IPMODE, I_HLNUM, I_HLV, I_CHLN, I_CNEXT };
 #define NO_HWND (-1)
+#define NB 16 /* boards */
 
 #endif
