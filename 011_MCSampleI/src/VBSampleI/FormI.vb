@@ -25,6 +25,8 @@ Public Class FormI
                 MsgBox("このボードはMC8581Pではありません。" & _
                        System.Environment.NewLine & _
                        "サンプルプログラムを終了します。", MsgBoxStyle.Information, "注意")
+                Nmc_Close(0)
+                gBdOpenFlg = False
                 End
             End If
 
