@@ -66,10 +66,10 @@ Partial Friend Class Form1
 	'		SpeedStr	:			速度
 	'----------------------------------------------------------------------------------
 	Private Function CheckSpeed(ByRef SpeedStr As String) As Boolean
-		Dim Speed As Integer '速度ﾃﾞｰﾀ
+		Dim Speed As Double '速度ﾃﾞｰﾀ
 		
-		Speed = Val(SpeedStr)
-		' Val returns a Double and the assignment to Integer rounds it, so "0.6" becomes 1 and
+		Speed = Math.Round(Val(SpeedStr))
+		' Val returns a Double and Math.Round rounds it to a whole number, so "0.6" becomes 1 and
 		' passes while "0.4" becomes 0 and fails. Empty or non-numeric text reads as 0 and is
 		' rejected.
 		If Speed < 1 Or Speed > 8000 Then
