@@ -43,11 +43,11 @@ Partial Friend Class FormD
 
     '速度チェック（返り値 False:範囲外として繰越禁止）
     Private Function CheckSpeed(ByRef SpeedStr As String) As Boolean
-        Dim Speed As Integer
+        Dim Speed As Double
 
-        ' Val returns a Double that is rounded into an Integer, so "0.6" becomes 1 and "8000.4"
-        ' becomes 8000, and both pass.
-        Speed = Val(SpeedStr)
+        ' Val returns a Double and Math.Round rounds it to a whole number, so "0.6" becomes 1 and
+        ' "8000.4" becomes 8000, and both pass.
+        Speed = Math.Round(Val(SpeedStr))
         ' Speed must be 1 to 8000. Empty text gives 0, which is rejected here.
         If Speed < 1 Or Speed > 8000 Then
             MsgBox("速度が範囲外です。速度は、1～8000です。")

@@ -91,6 +91,7 @@ Public Class Part016Tests
 
     <Theory>
     <InlineData("0", "100", "速度が範囲外です。速度は、1～8000です。")>
+    <InlineData("99999999999", "100", "速度が範囲外です。速度は、1～8000です。")>
     <InlineData("100", "-1", "距離が範囲外です。")>
     Public Sub BadSpeedOrDistance_ShowsTheMessage_AndDrivesNothing(speed As String, distance As String, message As String)
         Dim f = OpenFormD(MC8080P)
