@@ -35,10 +35,10 @@ Partial Friend Class Form1
 		End If
 	End Function
 	Private Function CheckSpeed(ByVal SpeedStr As String) As Boolean
-		Dim Speed As Integer
-		' The Double from Val is rounded when it is assigned to Integer. For example, 8000.4
-		' becomes 8000 and passes, while 0.4 becomes 0 and fails.
-		Speed = Val(SpeedStr)
+		Dim Speed As Double
+		' Math.Round rounds the Double from Val to a whole number. For example, 8000.4 becomes
+		' 8000 and passes, while 0.4 becomes 0 and fails.
+		Speed = Math.Round(Val(SpeedStr))
 		If Speed < 1 Or Speed > 8000 Then
 			MsgBox("速度が範囲外です。速度は、1～8000です。")
 			CheckSpeed = False

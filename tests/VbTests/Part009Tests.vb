@@ -49,6 +49,7 @@ Public Class Part009Tests
     ''' <summary>CheckSpeed (1-8000 after rounding) and CheckPulse (0-4294967295) on the X + button.</summary>
     <Theory>
     <InlineData("0.4", "10", SpeedMessage)>
+    <InlineData("99999999999", "10", SpeedMessage)>
     <InlineData("1000", "-1", PulseMessage)>
     <InlineData("8000.4", "10", Nothing)>
     <InlineData("1", "2", Nothing)>
