@@ -202,92 +202,92 @@ Partial Friend Class Form1
 	''' the last cached one. This keeps the screen from redrawing unchanged values.
 	''' </summary>
 	Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
-		Dim tmp1 As Integer
-		Dim tmp2 As Integer
-		tmp1 = Nmc_ReadReg0(0) ' RR0レジスタ読み込み
-		If tmp1 <> all_rr0 Then
-			LABEL_RR0.Text = ChgStrFromInt(tmp1)
-			all_rr0 = tmp1
+		Dim RegData As Integer
+		Dim LpData As Integer
+		RegData = Nmc_ReadReg0(0) ' RR0レジスタ読み込み
+		If RegData <> all_rr0 Then
+			LABEL_RR0.Text = ChgStrFromInt(RegData)
+			all_rr0 = RegData
 		End If
-		tmp1 = Nmc_ReadReg4(0) ' RR4レジスタ読み込み
-		If tmp1 <> all_rr4 Then
-			LABEL_RR4.Text = ChgStrFromInt(tmp1)
-			all_rr4 = tmp1
+		RegData = Nmc_ReadReg4(0) ' RR4レジスタ読み込み
+		If RegData <> all_rr4 Then
+			LABEL_RR4.Text = ChgStrFromInt(RegData)
+			all_rr4 = RegData
 		End If
-		tmp1 = Nmc_ReadReg5(0) ' RR5レジスタ読み込み
-		If tmp1 <> all_rr5 Then
-			LABEL_RR5.Text = ChgStrFromInt(tmp1)
-			all_rr5 = tmp1
+		RegData = Nmc_ReadReg5(0) ' RR5レジスタ読み込み
+		If RegData <> all_rr5 Then
+			LABEL_RR5.Text = ChgStrFromInt(RegData)
+			all_rr5 = RegData
 		End If
 
 		'X軸---------------------
-		tmp1 = Nmc_ReadReg1(0, 1) ' RR1レジスタ読み込み
-		If tmp1 <> x_rr1 Then
-			LABEL_X_RR1.Text = ChgStrFromInt(tmp1)
-			x_rr1 = tmp1
+		RegData = Nmc_ReadReg1(0, 1) ' RR1レジスタ読み込み
+		If RegData <> x_rr1 Then
+			LABEL_X_RR1.Text = ChgStrFromInt(RegData)
+			x_rr1 = RegData
 		End If
-		tmp1 = Nmc_ReadReg2(0, 1) ' RR2レジスタ読み込み
-		If tmp1 <> x_rr2 Then
-			LABEL_X_RR2.Text = ChgStrFromInt(tmp1)
-			x_rr2 = tmp1
+		RegData = Nmc_ReadReg2(0, 1) ' RR2レジスタ読み込み
+		If RegData <> x_rr2 Then
+			LABEL_X_RR2.Text = ChgStrFromInt(RegData)
+			x_rr2 = RegData
 		End If
 		' The position is shown as a signed decimal number, not as a bit pattern like the status
 		' registers.
-		tmp2 = Nmc_ReadLp(0, 1)
-		If tmp2 <> x_lp Then
-			LABEL_X_LP.Text = CStr(tmp2)
-			x_lp = tmp2
+		LpData = Nmc_ReadLp(0, 1)
+		If LpData <> x_lp Then
+			LABEL_X_LP.Text = CStr(LpData)
+			x_lp = LpData
 		End If
 
 		'Y軸---------------------
-		tmp1 = Nmc_ReadReg1(0, 2) ' RR1レジスタ読み込み
-		If tmp1 <> y_rr1 Then
-			LABEL_Y_RR1.Text = ChgStrFromInt(tmp1)
-			y_rr1 = tmp1
+		RegData = Nmc_ReadReg1(0, 2) ' RR1レジスタ読み込み
+		If RegData <> y_rr1 Then
+			LABEL_Y_RR1.Text = ChgStrFromInt(RegData)
+			y_rr1 = RegData
 		End If
-		tmp1 = Nmc_ReadReg2(0, 2) ' RR2レジスタ読み込み
-		If tmp1 <> y_rr2 Then
-			LABEL_Y_RR2.Text = ChgStrFromInt(tmp1)
-			y_rr2 = tmp1
+		RegData = Nmc_ReadReg2(0, 2) ' RR2レジスタ読み込み
+		If RegData <> y_rr2 Then
+			LABEL_Y_RR2.Text = ChgStrFromInt(RegData)
+			y_rr2 = RegData
 		End If
-		tmp2 = Nmc_ReadLp(0, 2)
-		If tmp2 <> y_lp Then
-			LABEL_Y_LP.Text = CStr(tmp2)
-			y_lp = tmp2
+		LpData = Nmc_ReadLp(0, 2)
+		If LpData <> y_lp Then
+			LABEL_Y_LP.Text = CStr(LpData)
+			y_lp = LpData
 		End If
 
 		'Z軸---------------------
-		tmp1 = Nmc_ReadReg1(0, 4) ' RR1レジスタ読み込み
-		If tmp1 <> z_rr1 Then
-			LABEL_Z_RR1.Text = ChgStrFromInt(tmp1)
-			z_rr1 = tmp1
+		RegData = Nmc_ReadReg1(0, 4) ' RR1レジスタ読み込み
+		If RegData <> z_rr1 Then
+			LABEL_Z_RR1.Text = ChgStrFromInt(RegData)
+			z_rr1 = RegData
 		End If
-		tmp1 = Nmc_ReadReg2(0, 4) ' RR2レジスタ読み込み
-		If tmp1 <> z_rr2 Then
-			LABEL_Z_RR2.Text = ChgStrFromInt(tmp1)
-			z_rr2 = tmp1
+		RegData = Nmc_ReadReg2(0, 4) ' RR2レジスタ読み込み
+		If RegData <> z_rr2 Then
+			LABEL_Z_RR2.Text = ChgStrFromInt(RegData)
+			z_rr2 = RegData
 		End If
-		tmp2 = Nmc_ReadLp(0, 4)
-		If tmp2 <> z_lp Then
-			LABEL_Z_LP.Text = CStr(tmp2)
-			z_lp = tmp2
+		LpData = Nmc_ReadLp(0, 4)
+		If LpData <> z_lp Then
+			LABEL_Z_LP.Text = CStr(LpData)
+			z_lp = LpData
 		End If
 
 		'U軸---------------------
-		tmp1 = Nmc_ReadReg1(0, 8) ' RR1レジスタ読み込み
-		If tmp1 <> u_rr1 Then
-			LABEL_U_RR1.Text = ChgStrFromInt(tmp1)
-			u_rr1 = tmp1
+		RegData = Nmc_ReadReg1(0, 8) ' RR1レジスタ読み込み
+		If RegData <> u_rr1 Then
+			LABEL_U_RR1.Text = ChgStrFromInt(RegData)
+			u_rr1 = RegData
 		End If
-		tmp1 = Nmc_ReadReg2(0, 8) ' RR2レジスタ読み込み
-		If tmp1 <> u_rr2 Then
-			LABEL_U_RR2.Text = ChgStrFromInt(tmp1)
-			u_rr2 = tmp1
+		RegData = Nmc_ReadReg2(0, 8) ' RR2レジスタ読み込み
+		If RegData <> u_rr2 Then
+			LABEL_U_RR2.Text = ChgStrFromInt(RegData)
+			u_rr2 = RegData
 		End If
-		tmp2 = Nmc_ReadLp(0, 8)
-		If tmp2 <> u_lp Then
-			LABEL_U_LP.Text = CStr(tmp2)
-			u_lp = tmp2
+		LpData = Nmc_ReadLp(0, 8)
+		If LpData <> u_lp Then
+			LABEL_U_LP.Text = CStr(LpData)
+			u_lp = LpData
 		End If
 	End Sub
 	'=================================
